@@ -1,0 +1,19 @@
+namespace PrintPreview5
+{
+    using System;
+    using System.Runtime.InteropServices;
+
+    [Guid("61902077-61B3-4895-ABF9-7E78BCA35F09")]
+    public enum eCalcType
+    {
+        /// <summary>
+        /// None is 0, so a zeroed setting means no totals are calculated.
+        /// </summary>
+        prCCNone = 0,
+        prCCCount = 1,
+        prCCSum = 2,
+        prCCMin = 3,
+        prCCMax = 4,
+        prCCAverage = 5
+    }
+}

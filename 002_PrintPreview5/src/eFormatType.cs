@@ -1,0 +1,15 @@
+namespace PrintPreview5
+{
+    using System;
+    using System.Runtime.InteropServices;
+
+    [Guid("8EE491FB-14C5-46C4-BB5A-38ED2A8F6A18")]
+    public enum eFormatType
+    {
+        prFMGeneral = 0,
+        prFMPercent = 1,
+        prFMNumber = 2,
+        prFMDateTime = 3,
+        prFMCurrency = 4
+    }
+}
