@@ -16,6 +16,12 @@ namespace PrintPreview5
     [ComSourceInterfaces("PrintPreview5.__Preview\0\0")]
     public class PreviewClass : _Preview, Preview, __Preview_Event {
         
+        public virtual extern event __Preview_CustomButtonClickEventHandler CustomButtonClick;
+        
+        public virtual extern event __Preview_PrintCompleteEventHandler PrintComplete;
+        
+        public virtual extern event __Preview_PrintCancelEventHandler PrintCancel;
+        
         /// <summary>
         /// The component fills or changes both strings in place, because they are marshalled as
         /// BSTRs in both directions. Callers must pass variables, not literals, and read them again

@@ -10,6 +10,9 @@ namespace PrintPreview5
     [ComImport, Guid("7A048862-57BD-4CF8-8D83-61D2043E5C03"), ClassInterface(ClassInterfaceType.None), ComSourceInterfaces("PrintPreview5.__class_WheelMouse" + "\0" + "\0"), TypeLibType(TypeLibTypeFlags.FCanCreate)]
     public class class_WheelMouseClass : _class_WheelMouse, class_WheelMouse, __class_WheelMouse_Event
     {
+        public virtual extern event __class_WheelMouse_MouseUpEventHandler MouseUp;
+        public virtual extern event __class_WheelMouse_MouseDownEventHandler MouseDown;
+
         /// <summary>
         /// The DispId must equal the one on _class_WheelMouse.Hook, or dispatch calls go to a
         /// different member.

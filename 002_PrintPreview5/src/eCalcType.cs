@@ -14,6 +14,12 @@ namespace PrintPreview5
         prCCSum = 2,
         prCCMin = 3,
         prCCMax = 4,
-        prCCAverage = 5
+        prCCAverage = 5,
+        /// <summary>
+        /// prCTError and prCTNone are -1: ModifyColumn's default for "leave as it is"; its other
+        /// declarations pass -1 in their place.
+        /// </summary>
+        prCTError = -1,
+        prCTNone = -1
     }
 }

@@ -12,6 +12,12 @@ namespace PrintPreview5
         /// <summary>
         /// Decimal alignment has no counterpart in eAlignType, which has Justify in its place.
         /// </summary>
-        prCADecimal = 3
+        prCADecimal = 3,
+        /// <summary>
+        /// prCAError and prCAMixed are -1: ModifyColumn's default for "leave as it is"; its other
+        /// declarations pass -1 in their place.
+        /// </summary>
+        prCAError = -1,
+        prCAMixed = -1
     }
 }

@@ -10,6 +10,12 @@ namespace PrintPreview5
         prFMPercent = 1,
         prFMNumber = 2,
         prFMDateTime = 3,
-        prFMCurrency = 4
+        prFMCurrency = 4,
+        /// <summary>
+        /// prFTError and prFTAuto are -1: ModifyColumn's default for "leave as it is"; its other
+        /// declarations pass -1 in their place.
+        /// </summary>
+        prFTError = -1,
+        prFTAuto = -1
     }
 }

@@ -108,7 +108,7 @@ Partial Class SuDokuGrid
         'SuDokuGrid
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.Color.Beige
         Me.Controls.Add(Me.ss)
         Me.Controls.Add(Me.lbLarge)

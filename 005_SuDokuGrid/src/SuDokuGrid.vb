@@ -13,8 +13,8 @@ Public Class SuDokuGrid
     Private newCurX As Integer
     Private newCurY As Integer
     Private newsqComplete As Integer
-    Private newSqX As Integer = 9
-    Private newSqY As Integer = 9
+    Private newSqX As Integer = 3
+    Private newSqY As Integer = 3
     Private newGX As Integer
     Private newGY As Integer
     Private newCurPt As Point
@@ -1552,6 +1552,36 @@ Public Class SuDokuGrid
     End Sub
 
     ''' <summary>
+    ''' Naked pairs, box by box. When two cells of a box allow only v1 and v2, those two numbers
+    ''' go there, so they are struck from the candidates and notes of the other empty cells of the
+    ''' box. Nothing is placed or painted; DoRest runs next and ends in DrawNotes.
+    ''' </summary>
+    Private Sub DoPairs()
+        Dim leftCol As Integer, topRow As Integer
+        Dim g As Integer, v1 As Integer, v2 As Integer, col As Integer, row As Integer
+        For g = 0 To 8
+            CurGrid = g
+            SetMyXY(g, leftCol, topRow)
+            For v1 = 1 To 8
+                For v2 = v1 + 1 To 9
+                    If FindPair(v1, v2) Then
+                        For row = topRow To topRow + 2
+                            For col = leftCol To leftCol + 2
+                                If MyRows(row).cells(col).Guess = 0 And Not (col = Find1.X And row = Find1.Y) And Not (col = Find2.X And row = Find2.Y) Then
+                                    MyRows(row).cells(col).Possible(v1) = False
+                                    MyRows(row).cells(col).Possible(v2) = False
+                                    MyRows(row).cells(col).Notes(v1) = False
+                                    MyRows(row).cells(col).Notes(v2) = False
+                                End If
+                            Next
+                        Next
+                    End If
+                Next
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Searches box CurGrid for two cells whose only candidates are v1 and v2 and stores them in
     ''' Find1 and Find2. When fewer are found it returns False, with -1 in the unset point.
     ''' </summary>
@@ -2431,19 +2461,22 @@ Public Class SuDokuGrid
         Dim n As Integer
         Dim pos As Integer = 0
         count = 0
-        ' The batch file and work.txt are relative paths, so the current directory is set to the
-        ' application folder first.
+        ' work.txt is a relative path, so the current directory is set to the application folder
+        ' first.
         ChDir(My.Application.Info.DirectoryPath)
         workFile = "work.txt"
-        FileOpen(1, "gensud.bat", OpenMode.Output)
-        ' One command line: dgen.exe, the puzzle count and DiffMax, with output redirected to
-        ' work.txt. Str puts a space before each positive number.
-        Print(1, "dgen.exe " & Str(Puzzles) & " " & Str(DiffMax) & " >" & workFile)
-        FileClose(1)
-        part = My.Application.Info.DirectoryPath & "\gensud.bat"
-        ' With Wait True and no timeout, Shell blocks until the batch file ends and then returns
-        ' 0.
-        result = Shell(part, AppWinStyle.Hide, True)
+        ' dgen.exe in the application folder gets the puzzle count and DiffMax; its output becomes
+        ' work.txt. Str puts a space before each positive number. Start waits for it to end.
+        Dim gen As New Process
+        gen.StartInfo.FileName = IO.Path.Combine(My.Application.Info.DirectoryPath, "dgen.exe")
+        gen.StartInfo.Arguments = Str(Puzzles) & " " & Str(DiffMax)
+        gen.StartInfo.UseShellExecute = False
+        gen.StartInfo.RedirectStandardOutput = True
+        gen.StartInfo.CreateNoWindow = True
+        gen.Start()
+        IO.File.WriteAllText(workFile, gen.StandardOutput.ReadToEnd())
+        gen.WaitForExit()
+        result = gen.ExitCode
         If result = 0 Then
             FileOpen(1, workFile, OpenMode.Input)
             LineInput(1)

@@ -272,7 +272,7 @@ namespace Xceed.SmartUI
           m_fitHeightToLayout = value;
 
           // The layout is refreshed before the change event, so handlers see the new arrangement.
-          if( ContainingCollection != null )
+          if( ContainingCollection != null && ContainingCollection.Layout != null )
             ContainingCollection.Layout.Refresh();
 
           OnFitHeightToLayoutChanged( EventArgs.Empty );
@@ -338,7 +338,7 @@ namespace Xceed.SmartUI
           m_fitWidthToLayout = value;
 
           // The layout is refreshed before the change event, so handlers see the new arrangement.
-          if( ContainingCollection != null )
+          if( ContainingCollection != null && ContainingCollection.Layout != null )
             ContainingCollection.Layout.Refresh();
 
           OnFitWidthToLayoutChanged( EventArgs.Empty );
@@ -678,7 +678,7 @@ namespace Xceed.SmartUI
 
           // Values past the end are clamped to the last slot. Example: Count 5 and value 9 gives
           // 4.
-          if( value > m_containingCollection.Count )
+          if( value >= m_containingCollection.Count )
             value = m_containingCollection.Count - 1;
 
           // In design mode the last slot belongs to the click-here item, so the limit drops by one
@@ -2929,7 +2929,7 @@ namespace Xceed.SmartUI
         ch1 = m_text[num2];
         if( ch1 != '&' )
           builder1.Append( ch1 );
-        num2 = m_text.IndexOf( '&', num2 );
+        num2 = m_text.IndexOf( '&', num2 + 1 );
       }
       return builder1.ToString();
     }

@@ -178,11 +178,15 @@ namespace Xceed.SmartUI
 					return false;
 				}
 
-				// GetNextItem walks the control's items from the current one, nested items
-				// included; a null current item starts the walk.
-				m_currentSmartItem = smartControl.GetNextItem( m_currentSmartItem );
-				
+				// The walk starts at the collection's first item, goes on with GetNextItem through
+				// the control's items, nested items included, and ends where it leaves the
+				// collection's items and their child items.
 				if( null == m_currentSmartItem )
+					m_currentSmartItem = ( m_smartItems.Count > 0 ) ? m_smartItems[ 0 ] : null;
+				else
+					m_currentSmartItem = smartControl.GetNextItem( m_currentSmartItem );
+				
+				if( null == m_currentSmartItem || !this.IsInCollection( m_currentSmartItem ) )
 				{
 					return false;
 				}
@@ -218,6 +222,17 @@ namespace Xceed.SmartUI
 			#endregion
 
 			#region Private Members
+
+			private bool IsInCollection( SmartItem item )
+			{
+				for( ; item != null; item = item.ParentItem )
+				{
+					if( item.ContainingCollection == m_smartItems )
+						return true;
+				}
+
+				return false;
+			}
 
 			private SmartItemCollection m_smartItems = null;
 			private SmartItem m_currentSmartItem = null;

@@ -39,28 +39,28 @@ namespace Xceed.SmartUI.UIStyle.SmartSkins
         {
             Rectangle remaining = rectangle;
 
-            using (Pen anchorPen = new Pen(m_anchorColor, AnchorSize))
+            using (Pen anchorPen = new Pen(Color.FromArgb(m_anchorColor.A * ThemePaint.OpacityToAlpha(opacity) / 255, m_anchorColor), AnchorSize))
             {
                 switch (m_anchorPosition)
                 {
                     case AnchorStyles.Bottom:
                         remaining = new Rectangle(rectangle.Location, new Size(rectangle.Width, rectangle.Height - AnchorSize));
-                        graphics.DrawLine(anchorPen, rectangle.X, rectangle.Bottom - AnchorSize, rectangle.Right, rectangle.Bottom - AnchorSize);
+                        graphics.DrawLine(anchorPen, rectangle.X, rectangle.Bottom - AnchorSize, rectangle.Right - 1, rectangle.Bottom - AnchorSize);
                         break;
 
                     case AnchorStyles.Left:
                         remaining = new Rectangle(new Point(rectangle.X + AnchorSize, rectangle.Y), new Size(rectangle.Width - AnchorSize, rectangle.Height));
-                        graphics.DrawLine(anchorPen, rectangle.X, rectangle.Y, rectangle.X, rectangle.Bottom);
+                        graphics.DrawLine(anchorPen, rectangle.X, rectangle.Y, rectangle.X, rectangle.Bottom - 1);
                         break;
 
                     case AnchorStyles.Right:
                         remaining = new Rectangle(rectangle.Location, new Size(rectangle.Width - AnchorSize, rectangle.Height));
-                        graphics.DrawLine(anchorPen, rectangle.Right - AnchorSize, rectangle.Top, rectangle.Right - AnchorSize, rectangle.Bottom);
+                        graphics.DrawLine(anchorPen, rectangle.Right - AnchorSize, rectangle.Top, rectangle.Right - AnchorSize, rectangle.Bottom - 1);
                         break;
 
                     case AnchorStyles.Top:
                         remaining = new Rectangle(new Point(rectangle.X, rectangle.Y + AnchorSize), new Size(rectangle.Width, rectangle.Height - AnchorSize));
-                        graphics.DrawLine(anchorPen, rectangle.X, rectangle.Y, rectangle.Right, rectangle.Y);
+                        graphics.DrawLine(anchorPen, rectangle.X, rectangle.Y, rectangle.Right - 1, rectangle.Y);
                         break;
                 }
             }

@@ -90,7 +90,7 @@ namespace Xceed.SmartUI.UIStyle.SmartSkins
             }
             else
             {
-                using (LinearGradientBrush mBrushWindowGradient = new LinearGradientBrush(start, end, Color.FromArgb(alpha, m_color1), Color.FromArgb(alpha, m_color2)))
+                using (LinearGradientBrush mBrushWindowGradient = new LinearGradientBrush(start, end, Color.FromArgb(m_color1.A * alpha / 255, m_color1), Color.FromArgb(m_color2.A * alpha / 255, m_color2)))
                 {
                     graphics.FillRectangle(mBrushWindowGradient, rectangle);
                 }

@@ -106,7 +106,7 @@ namespace Xceed.SmartUI.UIStyle.SmartSkins
             {
                 using (GraphicsPath roundRect = CreateRoundRect(r2, m_radius))
                 {
-                    using (LinearGradientBrush buttonBrush = new LinearGradientBrush(start, end, Color.FromArgb(alpha, m_color1), Color.FromArgb(alpha, m_color2)))
+                    using (LinearGradientBrush buttonBrush = new LinearGradientBrush(start, end, Color.FromArgb(m_color1.A * alpha / 255, m_color1), Color.FromArgb(m_color2.A * alpha / 255, m_color2)))
                     {
                         SmoothingMode oldSmooth = graphics.SmoothingMode;
                         graphics.SmoothingMode = SmoothingMode.AntiAlias;
@@ -119,7 +119,7 @@ namespace Xceed.SmartUI.UIStyle.SmartSkins
             // Do we paint a bottom line
             if (!m_shadowColor.IsEmpty)
             {
-                using (Pen shadowPen = new Pen(alpha == 255 ? m_shadowColor : Color.FromArgb(alpha, m_shadowColor)))
+                using (Pen shadowPen = new Pen(Color.FromArgb(m_shadowColor.A * alpha / 255, m_shadowColor)))
                 {
                     graphics.DrawLine(shadowPen, rectangle.X + m_radius, rectangle.Bottom - 1, rectangle.Right - m_radius, rectangle.Bottom - 1);
                 }

@@ -1,0 +1,100 @@
+Imports System.Reflection
+
+' Windows Forms under Mono is not thread-safe (its file dialogs share a table), so tests run one
+' at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs the grid's jobs the way the program does: a shown window, real mouse events, and the
+''' dialogs they open answered while they are up.
+''' </summary>
+Public Module TestUtil
+    ''' <summary>
+    ''' The text of every message box shown during the last WithDialogs.
+    ''' </summary>
+    Public Messages As New List(Of String)
+
+    ''' <summary>
+    ''' Runs job; each message box it shows is recorded and closed with reply, any other modal
+    ''' form is handed to onDialog (left open when there is none).
+    ''' </summary>
+    Public Sub WithDialogs(ByVal job As Action, Optional ByVal reply As DialogResult = DialogResult.OK, Optional ByVal onDialog As Action(Of Form) = Nothing)
+        Messages.Clear()
+        Dim seen As New HashSet(Of Form)
+        Dim watch As New Timer With {.Interval = 50}
+        AddHandler watch.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                       If Not f.Modal OrElse Not f.Visible OrElse seen.Contains(f) Then Continue For
+                                       seen.Add(f)
+                                       If f.GetType().Name = "MessageBoxForm" Then
+                                           Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)).Trim())
+                                           f.DialogResult = reply
+                                       ElseIf onDialog IsNot Nothing Then
+                                           onDialog(f)
+                                       End If
+                                   Next
+                               End Sub
+        watch.Start()
+        Try
+            job()
+        Finally
+            watch.Stop()
+            watch.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A click on the centre of cell (row, col) with the given button: MouseDown, then MouseUp.
+    ''' </summary>
+    Public Sub ClickCell(ByVal grid As Control, ByVal row As Integer, ByVal col As Integer, Optional ByVal button As MouseButtons = MouseButtons.Left)
+        Dim e As New MouseEventArgs(button, 1, col * 50 + 25, row * 50 + 25, 0)
+        RaiseMouse(grid, "OnMouseDown", e)
+        RaiseMouse(grid, "OnMouseUp", e)
+    End Sub
+
+    Public Sub RaiseMouse(ByVal target As Control, ByVal handler As String, ByVal e As MouseEventArgs)
+        GetType(Control).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, New Object() {e})
+    End Sub
+
+    ''' <summary>
+    ''' The board's placed numbers as 81 characters, blank for empty, read back through the
+    ''' grid's own SaveWorkFile (its second line).
+    ''' </summary>
+    Public Function Board(ByVal grid As SuDokuGrid.SuDokuGrid) As String
+        grid.SaveWorkFile("Test")
+        Return File.ReadAllLines("WorkTest.sud")(1)
+    End Function
+
+    ''' <summary>
+    ''' The notes of cell (row, col) as the digits that are on, read back through SaveWorkFile.
+    ''' </summary>
+    Public Function NotesOf(ByVal grid As SuDokuGrid.SuDokuGrid, ByVal row As Integer, ByVal col As Integer) As String
+        grid.SaveWorkFile("Test")
+        Dim flags As String = File.ReadAllLines("WorkTest.sud")(2 + row * 9 + col)
+        Return String.Concat(Enumerable.Range(1, 9).Where(Function(n) flags(n - 1) = "Y"c).Select(Function(n) n.ToString()))
+    End Function
+
+    ''' <summary>
+    ''' Writes answers and placed numbers (81 characters each, "." for empty) as WorkLoad.sud with
+    ''' no notes, and loads it into the grid with LoadWorkFile.
+    ''' </summary>
+    Public Sub LoadBoard(ByVal grid As SuDokuGrid.SuDokuGrid, ByVal placed As String, Optional ByVal answers As String = Nothing)
+        Dim lines As New List(Of String) From {If(answers, placed).Replace("."c, " "c), placed.Replace("."c, " "c)}
+        lines.AddRange(Enumerable.Repeat("NNNNNNNNN", 81))
+        File.WriteAllLines("WorkLoad.sud", lines)
+        grid.LoadWorkFile("Load")
+    End Sub
+
+    ''' <summary>
+    ''' A grid shown on a form of its own, its board drawn.
+    ''' </summary>
+    Public Function NewGrid() As SuDokuGrid.SuDokuGrid
+        Dim f As New Form With {.AutoSize = True}
+        Dim grid As New SuDokuGrid.SuDokuGrid
+        f.Controls.Add(grid)
+        f.Show()
+        grid.DrawGrid()
+        Application.DoEvents()
+        Return grid
+    End Function
+End Module
