@@ -86,6 +86,16 @@ Public Module TestUtil
     End Sub
 
     ''' <summary>
+    ''' Answers a file dialog with path: types it as the file name and presses Open or Save.
+    ''' </summary>
+    Public Function ChooseFile(ByVal path As String) As Action(Of Form)
+        Return Sub(f)
+                   f.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+                   CType(f.AcceptButton, Button).PerformClick()
+               End Sub
+    End Function
+
+    ''' <summary>
     ''' A grid shown on a form of its own, its board drawn.
     ''' </summary>
     Public Function NewGrid() As SuDokuGrid.SuDokuGrid
@@ -98,3 +108,24 @@ Public Module TestUtil
         Return grid
     End Function
 End Module
+
+''' <summary>
+''' Each test gets the program's main window, shown, and closed after it.
+''' </summary>
+Public MustInherit Class MainFormTest
+    Implements IDisposable
+
+    Protected ReadOnly f As New SuDokuNet.frmSuDoku
+
+    Protected Sub New()
+        ' The program starts with 1 as its number.
+        SuDokuNet.modSudoku.Number = 1
+        f.Show()
+        Application.DoEvents()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        f.Close()
+        f.Dispose()
+    End Sub
+End Class

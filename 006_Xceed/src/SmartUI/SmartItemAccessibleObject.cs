@@ -14,11 +14,6 @@ namespace Xceed.SmartUI
       m_item = item;
     }
 
-    public SmartItem SmartItem
-    {
-      get { return m_item; }
-    }
-
     public override string Name
     {
       get { return m_item.AccessibleName; }
