@@ -2415,9 +2415,9 @@ Public Class SuDokuGrid
     End Sub
 
     ''' <summary>
-    ''' Builds a new puzzle from the external generator. It writes gensud.bat to run dgen.exe, waits
-    ''' for it to finish, and reads back work.txt: a rating line, the puzzle grid and its solution
-    ''' grid.
+    ''' Builds a new puzzle from the external generator. It runs dgen.exe, waits for it to finish
+    ''' with its output in work.txt, and reads that back: a rating line, the puzzle grid and its
+    ''' solution grid.
     ''' </summary>
     Public Sub CreateGrid()
         Dim skipLines As Integer

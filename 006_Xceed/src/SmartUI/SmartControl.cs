@@ -775,18 +775,6 @@ namespace Xceed.SmartUI
         item.InvokeOnDoubleClick();
     }
 
-    /// <summary>
-    /// One wheel notch scrolls three lines of the control's font.
-    /// </summary>
-    protected override void OnMouseWheel( MouseEventArgs e )
-    {
-      base.OnMouseWheel( e );
-
-      Point offset = m_items.OffsetScrollBars;
-      offset.Y -= e.Delta * 3 * this.Font.Height / 120;
-      m_items.OffsetScrollBars = offset;
-    }
-
     #endregion
 
     #region Focus, font, size
