@@ -672,8 +672,8 @@ Public Class SuDokuGrid
 
     ''' <summary>
     ''' Rebuilds both boards for MaxNum rows and columns: no guesses or answers, every number a
-    ''' candidate, no notes, and flashing and completion display stopped. The undo and redo stacks
-    ''' are left as they are.
+    ''' candidate, no notes, empty undo and redo stacks, and flashing and completion display
+    ''' stopped. No grid counts as loaded until a load or a new puzzle fills it.
     ''' </summary>
     Public Sub ClearGrid()
         Dim sqHeight As Short
@@ -721,7 +721,9 @@ Public Class SuDokuGrid
                 MyAnswers(row).cells(col).Guess = 0
             Next
         Next
-        FrameLoaded = True
+        MyUStack.Clear()
+        MyRStack.Clear()
+        FrameLoaded = False
         NeedSave = False
     End Sub
 
@@ -1029,10 +1031,7 @@ Public Class SuDokuGrid
 
     Public Sub SaveGrid()
         Dim num As Integer
-        sfd.ShowDialog()
-        ' The dialog starts with FileName "*.sud", five characters long. Only a longer name is
-        ' treated as a chosen file.
-        If Len(sfd.FileName) > 5 Then
+        If sfd.ShowDialog() = DialogResult.OK Then
             ' Every file routine here uses file number 1, so only one of them can have a file open
             ' at a time.
             FileOpen(1, sfd.FileName, OpenMode.Output)
@@ -1157,8 +1156,7 @@ Public Class SuDokuGrid
         Loading = True
         ClearGrid()
         DrawGrid()
-        ofd.ShowDialog()
-        If Len(ofd.FileName) > 5 Then
+        If ofd.ShowDialog() = DialogResult.OK Then
             FileOpen(1, ofd.FileName, OpenMode.Input)
             Dim line As String = LineInput(1)
             Dim col As Integer, row As Integer
@@ -1356,22 +1354,20 @@ Public Class SuDokuGrid
             Next
             For row = 0 To 8
                 For col = 0 To 8
-                    For n = 0 To 9
-                        If tally(row, col, 0) = 1 Then
-                            CurX = col
-                            CurY = row
-                            Curnum = tally(row, col, 1)
-                            GetGrid()
-                            If Not PutInGrid(False) Then
-                                Exit Sub
-                            End If
-                            ClearSq()
-                            placed += 1
-                            PaintNum(Brushes.Black)
-                            DrawNotes()
-                            Flash(row, col) = True
+                    If tally(row, col, 0) = 1 Then
+                        CurX = col
+                        CurY = row
+                        Curnum = tally(row, col, 1)
+                        GetGrid()
+                        If Not PutInGrid(False) Then
+                            Exit Sub
                         End If
-                    Next
+                        ClearSq()
+                        placed += 1
+                        PaintNum(Brushes.Black)
+                        DrawNotes()
+                        Flash(row, col) = True
+                    End If
                 Next
             Next
             ' A pass that places nothing ends the loop.
@@ -2249,53 +2245,53 @@ Public Class SuDokuGrid
                                     Flash(CurY, CurX) = True
                                 End If
                             End If
-                        End If
-                    ElseIf row1 > 0 And row3 > 0 Then
-                        box = 5
-                        count = 0
-                        lastNum = 0
-                        For pos = 3 To 5
-                            If MyRows(pos).cells(target).Possible(num) Then
-                                count += 1
-                                lastNum = num
-                                Curnum = num
-                                CurX = target
-                                CurY = pos
+                        ElseIf row1 > 0 And row3 > 0 Then
+                            box = 5
+                            count = 0
+                            lastNum = 0
+                            For pos = 3 To 5
+                                If MyRows(pos).cells(target).Possible(num) Then
+                                    count += 1
+                                    lastNum = num
+                                    Curnum = num
+                                    CurX = target
+                                    CurY = pos
+                                End If
+                            Next
+                            If count = 1 Then
+                                GetGrid()
+                                If PutInGrid(False) Then
+                                    ClearSq()
+                                    PaintNum(Brushes.Black)
+                                    DrawNotes()
+                                    Flash(CurY, CurX) = True
+                                Else
+                                    DrawNotes()
+                                End If
                             End If
-                        Next
-                        If count = 1 Then
-                            GetGrid()
-                            If PutInGrid(False) Then
-                                ClearSq()
-                                PaintNum(Brushes.Black)
-                                DrawNotes()
-                                Flash(CurY, CurX) = True
-                            Else
-                                DrawNotes()
-                            End If
-                        End If
-                    ElseIf row2 > 0 And row3 > 0 Then
-                        box = 2
-                        count = 0
-                        lastNum = 0
-                        For pos = 0 To 2
-                            If MyRows(pos).cells(target).Possible(num) Then
-                                count += 1
-                                lastNum = num
-                                Curnum = num
-                                CurX = target
-                                CurY = pos
-                            End If
-                        Next
-                        If count = 1 Then
-                            GetGrid()
-                            If PutInGrid(False) Then
-                                ClearSq()
-                                PaintNum(Brushes.Black)
-                                DrawNotes()
-                                Flash(CurY, CurX) = True
-                            Else
-                                DrawNotes()
+                        ElseIf row2 > 0 And row3 > 0 Then
+                            box = 2
+                            count = 0
+                            lastNum = 0
+                            For pos = 0 To 2
+                                If MyRows(pos).cells(target).Possible(num) Then
+                                    count += 1
+                                    lastNum = num
+                                    Curnum = num
+                                    CurX = target
+                                    CurY = pos
+                                End If
+                            Next
+                            If count = 1 Then
+                                GetGrid()
+                                If PutInGrid(False) Then
+                                    ClearSq()
+                                    PaintNum(Brushes.Black)
+                                    DrawNotes()
+                                    Flash(CurY, CurX) = True
+                                Else
+                                    DrawNotes()
+                                End If
                             End If
                         End If
                     End If
@@ -2314,17 +2310,7 @@ Public Class SuDokuGrid
             Next
         Next
         For box = 0 To 8
-            Select Case CurGrid
-                Case 0 : topRow = 0 : leftCol = 0
-                Case 1 : topRow = 0 : leftCol = 3
-                Case 2 : topRow = 0 : leftCol = 6
-                Case 3 : topRow = 3 : leftCol = 0
-                Case 4 : topRow = 3 : leftCol = 3
-                Case 5 : topRow = 3 : leftCol = 6
-                Case 6 : topRow = 6 : leftCol = 0
-                Case 7 : topRow = 6 : leftCol = 3
-                Case 8 : topRow = 6 : leftCol = 6
-            End Select
+            SetMyXY(box, leftCol, topRow)
             For pos = topRow To topRow + 2
                 For num = leftCol To leftCol + 2
                     If MyRows(pos).cells(num).Guess = 0 Then
@@ -2341,6 +2327,7 @@ Public Class SuDokuGrid
             Next
         Next
         For box = 0 To 8
+            SetMyXY(box, leftCol, topRow)
             For pos = topRow To topRow + 2
                 For num = leftCol To leftCol + 2
                     If MyRows(pos).cells(num).Guess = 0 Then
@@ -2375,6 +2362,7 @@ Public Class SuDokuGrid
             Next
         Next
         For box = 0 To 8
+            SetMyXY(box, leftCol, topRow)
             For pos = topRow To topRow + 2
                 For num = leftCol To leftCol + 2
                     If MyRows(pos).cells(num).Guess = 0 Then
@@ -2389,6 +2377,7 @@ Public Class SuDokuGrid
             Next
         Next
         For box = 0 To 8
+            SetMyXY(box, leftCol, topRow)
             For pos = topRow To topRow + 2
                 For num = leftCol To leftCol + 2
                     If cellCounts(box, pos, num, 0) = 1 Then
@@ -2545,6 +2534,7 @@ Public Class SuDokuGrid
             CurX = 0
             CurY = 0
             count = 0
+            Loading = True
             line = LineInput(1)
             For n = 1 To 11
                 CurX = 0
@@ -2569,7 +2559,7 @@ Public Class SuDokuGrid
                                     GetGrid()
                                     Curnum = CInt(Val(part))
                                     ' Givens go through PutInGrid so candidates shrink as the
-                                    ' puzzle is built.
+                                    ' puzzle is built; Loading keeps them off the undo stack.
                                     PutInGrid(False)
                                     PaintNum(Brushes.Black)
                                     DrawNotes()
@@ -2581,6 +2571,7 @@ Public Class SuDokuGrid
                     line = LineInput(1)
                 End If
             Next
+            Loading = False
             ' Three lines separate the puzzle from the solution, which has the same 11-line
             ' layout.
             line = LineInput(1)
@@ -2705,6 +2696,7 @@ Public Class SuDokuGrid
         CurX = 0
         CurY = 0
         count = 0
+        Loading = True
         line = LineInput(1)
         For n = 1 To 11
             CurX = 0
@@ -2739,6 +2731,7 @@ Public Class SuDokuGrid
                 line = LineInput(1)
             End If
         Next
+        Loading = False
         line = LineInput(1)
         line = LineInput(1)
         line = LineInput(1)
@@ -3061,7 +3054,7 @@ Public Class SuDokuGrid
 
     ''' <summary>
     ''' Pops the last record onto the redo stack and reverses it. An erase is undone by placing the
-    ''' number again; a placement is undone by erasing it without a new undo record.
+    ''' number again and a placement by erasing it, neither with a new undo record.
     ''' </summary>
     Public Sub DoUndo()
         BackToBlack()
@@ -3076,20 +3069,11 @@ Public Class SuDokuGrid
         CurY = CurUndo.myrow
         Curnum = CurUndo.Value
         GetGrid()
-        Dim colStart As Integer, rowStart As Integer
         If CurUndo.PValue = 0 Then
+            Loading = True
             PutInGrid(False)
+            Loading = False
             PaintNum(Brushes.Black)
-            SetMyXY(CurGrid, colStart, rowStart)
-            Dim col As Integer, row As Integer
-            For row = rowStart To rowStart + 2
-                For col = colStart To colStart + 2
-                    If MyRows(row).cells(col).Guess = 0 AndAlso (Not InCol(Curnum, col) And Not InRow(Curnum, row)) Then
-                        MyRows(row).cells(col).Possible(Curnum) = True
-                        MyRows(row).cells(col).Notes(Curnum) = True
-                    End If
-                Next
-            Next
             DrawNotes()
         Else
             DoErase(False)
@@ -3097,7 +3081,8 @@ Public Class SuDokuGrid
     End Sub
 
     ''' <summary>
-    ''' Moves the last undone record back to the undo stack and places its number again.
+    ''' Redoes the last undone record: its number is placed again, or erased again for an erase.
+    ''' PutInGrid or DoErase puts the record back on the undo stack.
     ''' </summary>
     Public Sub DoRedo()
         If MyRStack.Count = 0 Then
@@ -3105,15 +3090,18 @@ Public Class SuDokuGrid
             Exit Sub
         End If
         CurUndo = MyRStack.Pop()
-        MyUStack.Push(CurUndo)
         CurX = CurUndo.mycol
         CurY = CurUndo.myrow
         Curnum = CurUndo.Value
         GetGrid()
-        ClearSq()
-        PutInGrid(False)
-        PaintNum(Brushes.Black)
-        DrawNotes()
+        If CurUndo.PValue = 0 Then
+            DoErase(True)
+        Else
+            ClearSq()
+            PutInGrid(False)
+            PaintNum(Brushes.Black)
+            DrawNotes()
+        End If
     End Sub
 
     ''' <summary>
@@ -3233,7 +3221,6 @@ Public Class SuDokuGrid
     ''' </summary>
     Public Sub Solve()
         Dim num As Integer
-        Dim cursorHandle As Long
         Dim sq As Point
         Dim last As Integer = sqComplete
         Dim firstSq As Point
@@ -3341,7 +3328,6 @@ Public Class SuDokuGrid
                 ' board as it stands and returns.
                 If iterations Mod 100 = 0 AndAlso MessageBox.Show("Ther have been " & Str(iterations) & " Iterations - Do you wish to continue?", "SuDokuDotNet", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly, False) = DialogResult.No Then
                     Me.Invalidate()
-                    ModSodGrid.SetSystemCursor(CInt(cursorHandle), 32512)
                     Me.Cursor = Cursors.Default
                     Exit Sub
                 End If
@@ -3356,9 +3342,9 @@ Public Class SuDokuGrid
     ''' <summary>
     ''' Clears the cell at CurX, CurY and hands candidates back. The cell regains every number
     ''' missing from its row, column and box. Empty cells in its row, column and box regain the
-    ''' erased number where their own row or column lacks it. Restored candidates are also switched
-    ''' on as notes. CurGrid must match the cell. DoUndo passes False so undoing a placement adds no
-    ''' new record.
+    ''' erased number where their own row, column and box lack it. Restored candidates are also
+    ''' switched on as notes. CurGrid must match the cell. DoUndo passes False so undoing a
+    ''' placement adds no new record.
     ''' </summary>
     Private Sub DoErase(ByVal NeedUndo As Boolean)
         ' Read before the cell is cleared; from here on Curnum is the erased number.
@@ -3368,6 +3354,7 @@ Public Class SuDokuGrid
         End If
         ClearSq()
         MyRows(CurY).cells(CurX).Guess = 0
+        DoScore()
         Dim colStart As Integer, rowStart As Integer
         Dim n As Integer = 1
         For n = 1 To 9
@@ -3378,11 +3365,11 @@ Public Class SuDokuGrid
         Next
         Dim i As Integer
         For i = 0 To 8
-            If MyRows(i).cells(CurX).Guess = 0 AndAlso Not InRow(Curnum, i) Then
+            If MyRows(i).cells(CurX).Guess = 0 AndAlso Not InRow(Curnum, i) And Not InGrid(Curnum, GetSmallGrid(i + 1, CurX + 1) - 1) Then
                 MyRows(i).cells(CurX).Possible(Curnum) = True
                 MyRows(i).cells(CurX).Notes(Curnum) = True
             End If
-            If MyRows(CurY).cells(i).Guess = 0 AndAlso Not InCol(Curnum, i) Then
+            If MyRows(CurY).cells(i).Guess = 0 AndAlso Not InCol(Curnum, i) And Not InGrid(Curnum, GetSmallGrid(CurY + 1, i + 1) - 1) Then
                 MyRows(CurY).cells(i).Possible(Curnum) = True
                 MyRows(CurY).cells(i).Notes(Curnum) = True
             End If

@@ -95,10 +95,24 @@ Public Module TestUtil
                End Sub
     End Function
 
+    Private historyForgotten As Boolean
+
+    ''' <summary>
+    ''' Mono's file dialogs keep a history in ~/.mono/mwf_config and can hang when it names another
+    ''' folder, so a run starts without it, before its first dialog is made.
+    ''' </summary>
+    Public Sub ForgetFileDialogHistory()
+        If Not historyForgotten Then
+            File.Delete(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), ".mono", "mwf_config"))
+            historyForgotten = True
+        End If
+    End Sub
+
     ''' <summary>
     ''' A grid shown on a form of its own, its board drawn.
     ''' </summary>
     Public Function NewGrid() As SuDokuGrid.SuDokuGrid
+        ForgetFileDialogHistory()
         Dim f As New Form With {.AutoSize = True}
         Dim grid As New SuDokuGrid.SuDokuGrid
         f.Controls.Add(grid)
@@ -115,9 +129,11 @@ End Module
 Public MustInherit Class MainFormTest
     Implements IDisposable
 
-    Protected ReadOnly f As New SuDokuNet.frmSuDoku
+    Protected ReadOnly f As SuDokuNet.frmSuDoku
 
     Protected Sub New()
+        ForgetFileDialogHistory()
+        f = New SuDokuNet.frmSuDoku
         ' The program starts with 1 as its number.
         SuDokuNet.modSudoku.Number = 1
         f.Show()
