@@ -54,26 +54,12 @@ namespace Xceed.SmartUI
   /// Provides data for painting one SmartItem. Bounds starts at 0,0: the SmartPaint draws in the
   /// item's own coordinates.
   /// </summary>
-  public class SmartItemPaintEventArgs : EventArgs
+  public class SmartItemPaintEventArgs : SmartPaintEventArgs
   {
     public SmartItemPaintEventArgs( SmartItemPaint smartPaint, Rectangle bounds )
+      : base( smartPaint, bounds )
     {
-      m_smartPaint = smartPaint;
-      m_bounds = bounds;
     }
-
-    public SmartItemPaint SmartPaint
-    {
-      get { return m_smartPaint; }
-    }
-
-    public Rectangle Bounds
-    {
-      get { return m_bounds; }
-    }
-
-    SmartItemPaint m_smartPaint = null;
-    Rectangle m_bounds = Rectangle.Empty;
   }
 
   /// <summary>
