@@ -997,7 +997,7 @@ Public Class SuDokuGrid
     End Sub
 
     ''' <summary>
-    ''' Paints only once a note is found, so a cell without notes is left as drawn.
+    ''' Repaints the notes of the cell at CurX, CurY; a cell without notes is left blank.
     ''' </summary>
     Public Sub DrawNotesSq()
         Dim noteText As String = ""
@@ -1006,10 +1006,8 @@ Public Class SuDokuGrid
             If MyRows(CurY).cells(CurX).Notes(num) Then
                 noteText &= Str(num)
             End If
-            If noteText <> "" Then
-                PaintNote(noteText)
-            End If
         Next
+        PaintNote(noteText)
     End Sub
 
     ''' <summary>
@@ -2622,7 +2620,7 @@ Public Class SuDokuGrid
 
     ''' <summary>
     ''' Reads the puzzle again from the existing work.txt with the same parsing as CreateGrid,
-    ''' without running the generator or clearing the board. Title is appended to, not replaced.
+    ''' without running the generator or clearing the board. Title is set as CreateGrid sets it.
     ''' </summary>
     Public Sub ReStartGrid()
         Dim skipLines As Integer
@@ -2692,7 +2690,7 @@ Public Class SuDokuGrid
         Else
             part = "Random"
         End If
-        Title = Title & " - " & part & " - " & Mid(line, 11, 2)
+        Title = " - " & part & " - " & Mid(line, 11, 2)
         CurX = 0
         CurY = 0
         count = 0
@@ -3070,6 +3068,7 @@ Public Class SuDokuGrid
         Curnum = CurUndo.Value
         GetGrid()
         If CurUndo.PValue = 0 Then
+            ClearSq()
             Loading = True
             PutInGrid(False)
             Loading = False
@@ -3170,7 +3169,7 @@ Public Class SuDokuGrid
 
     ''' <summary>
     ''' Counts filled cells into sqComplete and the status strip. A count of 81 means a full board
-    ''' and starts the Timer2 display.
+    ''' and starts the Timer2 display; a lower count ends it and repaints the board.
     ''' </summary>
     Private Sub DoScore()
         sqComplete = 0
@@ -3185,6 +3184,9 @@ Public Class SuDokuGrid
         tsComplete.Text = Str(sqComplete)
         If sqComplete = 81 Then
             Timer2.Enabled = True
+        ElseIf Timer2.Enabled Then
+            Timer2.Enabled = False
+            Invalidate()
         End If
     End Sub
 

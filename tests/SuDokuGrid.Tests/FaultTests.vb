@@ -100,6 +100,66 @@ Public Class FaultTests
         Assert.Equal(restart.Replace("."c, " "c), Board(grid))
     End Sub
 
+    <Fact>
+    Public Sub RestartTitlesThePuzzleAsNewDid()
+        Dim grid = NewGrid()
+        grid.Severity = SuDokuGrid.SuDokuGrid.Difficulty.Easy
+        grid.CreateGrid()
+        Dim title As String = grid.Title
+        grid.ReStartGrid()
+        Assert.Equal(title, grid.Title)
+    End Sub
+
+    ' What the board shows
+
+    <Fact>
+    Public Sub NoteTakenOffLeavesTheCellBlank()
+        Dim grid = NewGrid()
+        Dim blank = CellPixels(grid, 0, 0)
+        grid.Curnum = 8
+        ClickCell(grid, 0, 0, MouseButtons.Right)
+        Assert.NotEqual(blank, CellPixels(grid, 0, 0))
+        ClickCell(grid, 0, 0, MouseButtons.Right)
+        Assert.Equal(blank, CellPixels(grid, 0, 0))
+    End Sub
+
+    <Fact>
+    Public Sub UndoOfAnEraseShowsTheNumberWithoutNotes()
+        Dim grid = Loaded(Puzzle, Solution)
+        Dim six = CellPixels(grid, 1, 0)
+        grid.Erasing = True
+        ClickCell(grid, 1, 0)
+        grid.DoUndo()
+        Assert.Equal(six, CellPixels(grid, 1, 0))
+    End Sub
+
+    <Fact>
+    Public Sub EraseOnAFinishedBoardEndsTheCompletionDisplay()
+        Dim grid = Loaded(Puzzle, Solution)
+        Dim given = CellPixels(grid, 0, 0)
+        grid.Curnum = 4
+        ClickCell(grid, 0, 2, MouseButtons.Right)
+        Dim noted = CellPixels(grid, 0, 2)
+        grid.Solve()
+        Wait(300)
+        grid.Erasing = True
+        ClickCell(grid, 0, 2)
+        Wait(300)
+        ' The erased cell notes the 4 it alone allows, and the givens are black again.
+        Assert.Equal(noted, CellPixels(grid, 0, 2))
+        Assert.Equal(given, CellPixels(grid, 0, 0))
+    End Sub
+
+    ''' <summary>
+    ''' Lets the timers tick for ms milliseconds.
+    ''' </summary>
+    Private Sub Wait(ByVal ms As Integer)
+        Dim until As Date = Now.AddMilliseconds(ms)
+        Do While Now < until
+            Application.DoEvents()
+        Loop
+    End Sub
+
     ' File dialogs
 
     <Fact>

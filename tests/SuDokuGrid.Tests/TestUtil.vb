@@ -75,6 +75,20 @@ Public Module TestUtil
     End Function
 
     ''' <summary>
+    ''' The colours inside cell (row, col), within the 4-pixel lines, read back from the screen
+    ''' once the pending paints are done.
+    ''' </summary>
+    Public Function CellPixels(ByVal grid As Control, ByVal row As Integer, ByVal col As Integer) As Integer()
+        Application.DoEvents()
+        Using shot As New Drawing.Bitmap(42, 42)
+            Using g = Drawing.Graphics.FromImage(shot)
+                g.CopyFromScreen(grid.PointToScreen(New Drawing.Point(col * 50 + 4, row * 50 + 4)), Drawing.Point.Empty, shot.Size)
+            End Using
+            Return (From y In Enumerable.Range(0, 42) From x In Enumerable.Range(0, 42) Select shot.GetPixel(x, y).ToArgb()).ToArray()
+        End Using
+    End Function
+
+    ''' <summary>
     ''' Writes answers and placed numbers (81 characters each, "." for empty) as WorkLoad.sud with
     ''' no notes, and loads it into the grid with LoadWorkFile.
     ''' </summary>
