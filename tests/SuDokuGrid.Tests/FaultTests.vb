@@ -56,10 +56,13 @@ Public Class FaultTests
         Dim grid = Loaded(Puzzle, Solution)
         grid.Curnum = 2
         ClickCell(grid, 0, 8)
+        Dim nine = CellPixels(grid, 2, 1)
         grid.Erasing = True
         ClickCell(grid, 2, 1)
         grid.DoUndo()
-        ' The 9 is back at (2,1), so no other cell of box 0 may note it.
+        ' The 9 is back at (2,1), drawn without the notes the erase gave it, and no other cell of
+        ' box 0 may note it.
+        Assert.Equal(nine, CellPixels(grid, 2, 1))
         Assert.Equal("", NotesOf(grid, 0, 2))
         grid.DoUndo()
         Assert.Equal(Puzzle.Replace("."c, " "c), Board(grid))
@@ -121,16 +124,6 @@ Public Class FaultTests
         Assert.NotEqual(blank, CellPixels(grid, 0, 0))
         ClickCell(grid, 0, 0, MouseButtons.Right)
         Assert.Equal(blank, CellPixels(grid, 0, 0))
-    End Sub
-
-    <Fact>
-    Public Sub UndoOfAnEraseShowsTheNumberWithoutNotes()
-        Dim grid = Loaded(Puzzle, Solution)
-        Dim six = CellPixels(grid, 1, 0)
-        grid.Erasing = True
-        ClickCell(grid, 1, 0)
-        grid.DoUndo()
-        Assert.Equal(six, CellPixels(grid, 1, 0))
     End Sub
 
     <Fact>
