@@ -82,16 +82,19 @@ namespace Xceed.SmartUI.UIStyle.Win32
 
       tempFileName = System.IO.Path.GetTempFileName();
 
-      bitmap.Save( tempFileName, System.Drawing.Imaging.ImageFormat.Bmp );
-
-      newBitmap = this.ConvertBitmapFromFile( tempFileName );
-
-      // If ConvertBitmapFromFile throws, this delete is not reached and the temporary file stays
-      // on disk.
-      if( tempFileName.Length > 0 )
+      try
       {
-        System.IO.File.Delete( tempFileName );
-        tempFileName = string.Empty;
+        bitmap.Save( tempFileName, System.Drawing.Imaging.ImageFormat.Bmp );
+
+        newBitmap = this.ConvertBitmapFromFile( tempFileName );
+      }
+      finally
+      {
+        if( tempFileName.Length > 0 )
+        {
+          System.IO.File.Delete( tempFileName );
+          tempFileName = string.Empty;
+        }
       }
 
       if( newBitmap != null )

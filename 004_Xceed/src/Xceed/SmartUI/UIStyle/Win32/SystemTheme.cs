@@ -71,13 +71,10 @@ namespace Xceed.SmartUI.UIStyle.Win32
       StringBuilder sizeBuff, int maxSizeChars
     );
 
-    /// <summary>
-    /// The source is taken as an int, so the pointer passed to it must fit in 32 bits.
-    /// </summary>
     [ DllImport( "kernel32.dll", EntryPoint = "RtlMoveMemory" ) ]
     private static extern void CopyMemory(
       byte[] destination,
-      int source,
+      IntPtr source,
       int length
     );
 
@@ -180,9 +177,7 @@ namespace Xceed.SmartUI.UIStyle.Win32
 
             byte[] data = new byte[ res_size ];
 
-            // The pointer is cut to 32 bits by ToInt32, which throws on a 64-bit address that does
-            // not fit.
-            CopyMemory( data, res_id_ptr.ToInt32(), res_size );
+            CopyMemory( data, res_id_ptr, res_size );
 
             StringBuilder s = null;
             int empty_bytes = 0;
