@@ -231,11 +231,13 @@ namespace Xceed.SmartUI.Tests
       Assert.Equal( new object[] { a }, ToList( m_control.Items, SmartItemList.EnumeratorType.VisibleSmartItems ) );
       Assert.Equal( 2, ToList( a.Items, SmartItemList.EnumeratorType.SmartItemsFromTypeWithChildItems ).Count );
       Assert.Equal( 4, ToList( m_control.Items, SmartItemList.EnumeratorType.SmartItemsFromTypeWithChildItems ).Count );
+      // Without inheritance only items of exactly the asked type count, and TextItem derives from SmartItem.
+      Assert.Empty( ToList( m_control.Items, SmartItemList.EnumeratorType.SmartItemsFromTypeWithChildItems, false ) );
     }
 
-    static List<object> ToList( SmartItemCollection items, SmartItemList.EnumeratorType type )
+    static List<object> ToList( SmartItemCollection items, SmartItemList.EnumeratorType type, bool inherit = true )
     {
-      SmartItemList list = new SmartItemList( items, type ) { Type = typeof( SmartItem ) };
+      SmartItemList list = new SmartItemList( items, type ) { Type = typeof( SmartItem ), Inherit = inherit };
       List<object> result = new List<object>();
       foreach( object item in list )
         result.Add( item );

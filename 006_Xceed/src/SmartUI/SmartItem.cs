@@ -1190,6 +1190,7 @@ namespace Xceed.SmartUI
           m_useMnemonic = value;
           this.CalculateIdealSize();
           this.Invalidate();
+          OnUseMnemonicChanged( EventArgs.Empty );
         }
       }
     }

@@ -191,8 +191,9 @@ namespace Xceed.SmartUI
 					return false;
 				}
 
-				// IsAssignableFrom accepts the type itself and any subtype.
-				if( m_type.IsAssignableFrom( m_currentSmartItem.GetType() ) )
+				// An exact type match always qualifies; subtypes qualify only when m_inherit is set.
+				if( ( m_currentSmartItem.GetType() == m_type ) ||
+					( m_inherit && m_type.IsAssignableFrom( m_currentSmartItem.GetType() ) ) )
 				{
 					return true;
 				}

@@ -92,7 +92,7 @@ namespace Xceed.SmartUI.ScrollBars
                     m_startOffsetScrollBars.X,
                       (int)( m_startOffsetScrollBars.Y + deltaPosition *
                           this.ContainingCollection.AssociatedCollection.Layout.SizeNeededForDrawingSmartItems.Height /
-                          Math.Max( ( this.ContainingCollection.AssociatedCollection.SizeAvailableForDrawingItems.Height - 2 * SystemInformation.HorizontalScrollBarThumbWidth), 1 ) ) );
+                          Math.Max( ( this.ContainingCollection.AssociatedCollection.SizeAvailableForDrawingItems.Height - 2 * SystemInformation.VerticalScrollBarWidth), 1 ) ) );
 
               }
               else

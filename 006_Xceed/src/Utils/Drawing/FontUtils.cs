@@ -65,8 +65,9 @@ namespace Xceed.Utils.Drawing
                         }
                         catch( ArithmeticException )
                         {
-                            // Can happen if the font is real big(like 1024, 1000 seems to be ok)
-                            nonBoldFont = new Font( font, FontStyle.Regular );
+                            // Can happen if the font is real big(like 1024, 1000 seems to be ok): the
+                            // plain measurement is kept.
+                            return textSize;
                         }
 
                         textRegions = graphics.MeasureCharacterRanges( 
