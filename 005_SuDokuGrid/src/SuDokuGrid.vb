@@ -725,6 +725,7 @@ Public Class SuDokuGrid
         MyRStack.Clear()
         FrameLoaded = False
         NeedSave = False
+        gr.Dispose()
     End Sub
 
     ''' <summary>
@@ -826,6 +827,7 @@ Public Class SuDokuGrid
             rect.X = CInt(rect.X + cWid / 5)
             gr.DrawString(numText, lbLarge.Font, c, rect)
         End If
+        gr.Dispose()
     End Sub
 
     ''' <summary>
@@ -840,6 +842,7 @@ Public Class SuDokuGrid
             ClearSq()
             gr.DrawString(s, lbSmall.Font, Brushes.Black, rect)
         End If
+        gr.Dispose()
     End Sub
 
     ''' <summary>
@@ -1017,6 +1020,7 @@ Public Class SuDokuGrid
     Public Sub ClearSq()
         Dim gr As Graphics = Graphics.FromHwnd(Me.Handle)
         If CurX < 0 Or CurY < 0 Or CurX > 8 Or CurY > 9 Then
+            gr.Dispose()
             Exit Sub
         End If
         Dim rect As Rectangle = MyRows(CurY).cells(CurX).cRect
@@ -1025,6 +1029,7 @@ Public Class SuDokuGrid
         rect.Width = rect.Width - 8
         rect.Height = rect.Height - 8
         gr.FillRectangle(Brushes.Beige, rect)
+        gr.Dispose()
     End Sub
 
     Public Sub SaveGrid()
@@ -1156,62 +1161,65 @@ Public Class SuDokuGrid
         DrawGrid()
         If ofd.ShowDialog() = DialogResult.OK Then
             FileOpen(1, ofd.FileName, OpenMode.Input)
-            Dim line As String = LineInput(1)
-            Dim col As Integer, row As Integer
-            For row = 0 To MaxNum - 1
-                For col = 0 To MaxNum - 1
-                    ' Mid is 1-based: row 2, column 4 is character 2 * 9 + 4 + 1 = 23.
-                    pos = row * MaxNum + col + 1
-                    cellChar = CChar(Mid(line, pos, 1))
-                    If cellChar = " " Then
-                        Curnum = 0
-                    Else
-                        Curnum = Val(cellChar)
-                    End If
-                    MyRows(row).cells(col).Answer = Curnum
+            Try
+                Dim line As String = LineInput(1)
+                Dim col As Integer, row As Integer
+                For row = 0 To MaxNum - 1
+                    For col = 0 To MaxNum - 1
+                        ' Mid is 1-based: row 2, column 4 is character 2 * 9 + 4 + 1 = 23.
+                        pos = row * MaxNum + col + 1
+                        cellChar = CChar(Mid(line, pos, 1))
+                        If cellChar = " " Then
+                            Curnum = 0
+                        Else
+                            Curnum = Val(cellChar)
+                        End If
+                        MyRows(row).cells(col).Answer = Curnum
+                    Next
                 Next
-            Next
-            line = LineInput(1)
-            For row = 0 To MaxNum - 1
-                For col = 0 To MaxNum - 1
-                    pos = row * MaxNum + col + 1
-                    cellChar = CChar(Mid(line, pos, 1))
-                    If cellChar = " " Then
-                        Curnum = 0
-                    Else
-                        Curnum = Val(cellChar)
-                    End If
-                    CurX = col
-                    CurY = row
-                    GetGrid()
-                    ' A blank sets Curnum to 0, which PutInGrid turns down, so the cell stays
-                    ' empty. Each guess goes through PutInGrid so candidates shrink as the board
-                    ' fills.
-                    PutInGrid(False)
-                Next
-            Next
-            CurY = 0
-            CurX = 0
-            ' Note lines follow cell order: CurX wraps after column 8 and CurY moves down. A line
-            ' with no Y is skipped, leaving that cell's notes as ClearGrid set them.
-            For row = 1 To 81
                 line = LineInput(1)
-                If InStr(line, "Y") <> 0 Then
-                    ShowNotes = True
-                    If MyRows(CurY).cells(CurX).Guess = 0 Then
-                        For col = 1 To 9
-                            ch = CChar(Mid(line, col, 1))
-                            MyRows(CurY).cells(CurX).Notes(col) = (ch = "Y")
-                        Next
-                        DrawNotesSq()
+                For row = 0 To MaxNum - 1
+                    For col = 0 To MaxNum - 1
+                        pos = row * MaxNum + col + 1
+                        cellChar = CChar(Mid(line, pos, 1))
+                        If cellChar = " " Then
+                            Curnum = 0
+                        Else
+                            Curnum = Val(cellChar)
+                        End If
+                        CurX = col
+                        CurY = row
+                        GetGrid()
+                        ' A blank sets Curnum to 0, which PutInGrid turns down, so the cell stays
+                        ' empty. Each guess goes through PutInGrid so candidates shrink as the board
+                        ' fills.
+                        PutInGrid(False)
+                    Next
+                Next
+                CurY = 0
+                CurX = 0
+                ' Note lines follow cell order: CurX wraps after column 8 and CurY moves down. A line
+                ' with no Y is skipped, leaving that cell's notes as ClearGrid set them.
+                For row = 1 To 81
+                    line = LineInput(1)
+                    If InStr(line, "Y") <> 0 Then
+                        ShowNotes = True
+                        If MyRows(CurY).cells(CurX).Guess = 0 Then
+                            For col = 1 To 9
+                                ch = CChar(Mid(line, col, 1))
+                                MyRows(CurY).cells(CurX).Notes(col) = (ch = "Y")
+                            Next
+                            DrawNotesSq()
+                        End If
                     End If
-                End If
-                CurX = (CurX + 1) Mod 9
-                If CurX = 0 Then
-                    CurY += 1
-                End If
-            Next
-            FileClose(1)
+                    CurX = (CurX + 1) Mod 9
+                    If CurX = 0 Then
+                        CurY += 1
+                    End If
+                Next
+            Finally
+                FileClose(1)
+            End Try
             NeedSave = False
             FrameLoaded = True
             Loading = False
@@ -2481,6 +2489,7 @@ Public Class SuDokuGrid
                     Loop
                     If EOF(1) Then
                         If skipLines > 0 Then
+                            FileClose(1)
                             FileOpen(1, workFile, OpenMode.Input)
                             For n = 1 To skipLines
                                 LineInput(1)
@@ -2508,10 +2517,14 @@ Public Class SuDokuGrid
                             highest = CInt(Val(part))
                         End If
                         If Val(part) = Puzzles Then
+                            FileClose(1)
                             FileOpen(1, workFile, OpenMode.Input)
                             For n = 1 To skipLines
                                 LineInput(1)
                             Next
+                            ' Read on to this grid's header: its puzzle is the one taken.
+                            Do While LineInput(1) <> line
+                            Loop
                             found = True
                         End If
                     End If
@@ -2645,6 +2658,7 @@ Public Class SuDokuGrid
                 Loop
                 If EOF(1) Then
                     If skipLines > 0 Then
+                        FileClose(1)
                         FileOpen(1, workFile, OpenMode.Input)
                         For n = 1 To skipLines
                             LineInput(1)
@@ -2670,10 +2684,14 @@ Public Class SuDokuGrid
                         highest = CInt(Val(part))
                     End If
                     If Val(part) = Puzzles Then
+                        FileClose(1)
                         FileOpen(1, workFile, OpenMode.Input)
                         For n = 1 To skipLines
                             LineInput(1)
                         Next
+                        ' Read on to this grid's header: its puzzle is the one taken.
+                        Do While LineInput(1) <> line
+                        Loop
                         found = True
                     End If
                 End If

@@ -52,19 +52,26 @@ Public Class PuzzleTests
         Return rows
     End Function
 
+    ''' <summary>
+    ''' The second grid is taken when it is in range, or when it is rated as the puzzle count (10 for
+    ''' Moderate).
+    ''' </summary>
     <Fact>
     Public Sub RestartScansPastAPuzzleOutOfRange()
-        Dim lines As New List(Of String) From {"generator", "2 puzzles", "grid   1 (32)"}
-        lines.AddRange(Layout(FormTests.Solution.Substring(0, 70) & New String("."c, 11)))
-        lines.AddRange({"", "solution"})
-        lines.AddRange(Layout(FormTests.Solution))
-        lines.Add("grid   2 (30)")
-        lines.AddRange(Layout(FormTests.Puzzle))
-        lines.AddRange({"", "solution"})
-        lines.AddRange(Layout(FormTests.Solution))
-        File.WriteAllLines(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "work.txt"), lines)
-        f.mnuRestart.PerformClick()
-        Assert.Equal(FormTests.Puzzle.Replace("."c, " "c), Board(f.Grid))
-        Assert.Equal(" - Moderate - 30", f.Grid.Title)
+        f.mnuModerate.PerformClick()
+        For Each rating In {"30", "10"}
+            Dim lines As New List(Of String) From {"generator", "2 puzzles", "grid   1 (32)"}
+            lines.AddRange(Layout(FormTests.Solution.Substring(0, 70) & New String("."c, 11)))
+            lines.AddRange({"", "solution"})
+            lines.AddRange(Layout(FormTests.Solution))
+            lines.Add("grid   2 (" & rating & ")")
+            lines.AddRange(Layout(FormTests.Puzzle))
+            lines.AddRange({"", "solution"})
+            lines.AddRange(Layout(FormTests.Solution))
+            File.WriteAllLines(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "work.txt"), lines)
+            f.mnuRestart.PerformClick()
+            Assert.Equal(FormTests.Puzzle.Replace("."c, " "c), Board(f.Grid))
+            Assert.Equal(" - Moderate - " & rating, f.Grid.Title)
+        Next
     End Sub
 End Class
