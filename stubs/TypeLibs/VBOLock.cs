@@ -1,5 +1,5 @@
 // Stand-in for the VBOLock control's type library: the interface and the event interface that
-// AxVBOLock's AxLockIt (AXINTER_1.CS) calls, with the members exactly as it calls them. The
+// AxVBOLock's AxLockIt (AxLockIt.cs) calls, with the members exactly as it calls them. The
 // DispIds are those that AxLockIt gives its properties. The IIDs belong to the control's type
 // library and are not known here, so none is given: on Windows, reference the control's own
 // interop assembly (tlbimp of the registered control) instead.
