@@ -32,7 +32,7 @@ Module HTMLHelp
     Sub ShowHtmlHelp(ByVal tHelpFile As String, ByVal tHelpPage As String)
         ' The caller handle is 0, so the help viewer opens with no owner window, showing the topic
         ' tHelpPage inside tHelpFile.
-        HtmlHelpTopic(HH_DISPLAY_TOPIC, tHelpFile, HH_DISPLAY_TOPIC, tHelpPage)
+        HtmlHelpTopic(0, tHelpFile, HH_DISPLAY_TOPIC, tHelpPage)
     End Sub
 
 End Module
