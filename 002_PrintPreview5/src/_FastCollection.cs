@@ -6,66 +6,6 @@ using VBA;
 
 namespace PrintPreview5
 {
-    [Guid("1BD3A68B-64A8-48B0-9DE4-9E8AFE72B641")]
-    public enum PrintQualityType
-    {
-        /// <summary>
-        /// Quality values are negative so that a positive number can stand for a resolution instead
-        /// of a named level.
-        /// </summary>
-        prPQDraft = -1,
-        prPQLow = -2,
-        prPQMedium = -3,
-        prPQHigh = -4
-    }
-
-    [Guid("C8206BA1-CE15-4676-889F-C54ED9865434")]
-    public enum PrinterScaleType
-    {
-        /// <summary>
-        /// These numbers match the VBA ScaleMode constants for the same units, so they must not be
-        /// renumbered.
-        /// </summary>
-        prTwip = 1,
-        prInch = 5,
-        prMillimeter = 6,
-        prCentimeter = 7
-    }
-
-    [Guid("DE44E4E9-4C1F-48CE-A3A2-E5526FEB7BBF")]
-    public enum SortType
-    {
-        prNone,
-        prAscending,
-        prDescending
-    }
-
-    [Guid("78A72C76-FCB0-42DE-95DC-193EF58FF887")]
-    public enum VertAlignType
-    {
-        prTop,
-        prBottom
-    }
-
-    [Guid("1AC635B7-3FE5-4202-AFA3-7A49934AB11B")]
-    public enum WindowStateType
-    {
-        prNormal,
-        prMinimized,
-        prMaximized
-    }
-
-    [Guid("8CCF7AB8-8F68-41AA-9DC0-1C980267440C")]
-    public enum ZoomType
-    {
-        /// <summary>
-        /// Zoom presets are negative so that positive values stay free for a plain zoom percentage.
-        /// </summary>
-        prZMDefault = -1,
-        prZMPageWidth = -2,
-        prZMWholePage = -3,
-        prZMTwoPages = -4
-    }
     /// <summary>
     /// Member order and DispIds must match the component's type library, since calls are bound by
     /// vtable slot and dispatch id; reordering or renumbering members breaks the calls.
