@@ -165,8 +165,8 @@ namespace PrintPreview5 {
             System.Runtime.InteropServices.ComTypes.IConnectionPoint oConnectionPoint = null;
             // This GUID names the preview event interface looked up on the container. It is a
             // different interface from the wheel mouse one.
-            System.Guid tmp = new System.Guid(new byte[] { 127, 185, 75, 69, 138, 78, 41, 73, 156, 195, 209, 8, 163, 133, 115, 199 });
-            this.m_ConnectionPointContainer.FindConnectionPoint(ref tmp, out oConnectionPoint);
+            System.Guid eventInterfaceId = new System.Guid(new byte[] { 127, 185, 75, 69, 138, 78, 41, 73, 156, 195, 209, 8, 163, 133, 115, 199 });
+            this.m_ConnectionPointContainer.FindConnectionPoint(ref eventInterfaceId, out oConnectionPoint);
             this.m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint)oConnectionPoint;
 
             this.m_aEventSinkHelpers = new System.Collections.ArrayList();

@@ -126,10 +126,10 @@ namespace PrintPreview5 {
         private void Init() {
             System.Runtime.InteropServices.ComTypes.IConnectionPoint oConnectionPoint = null;
             // This GUID names the event interface that is requested from the container.
-            System.Guid tmp = new System.Guid(new byte[] { 87, 80, 80, 170, 153, 44, 174, 66, 182, 181, 168, 188, 52, 53, 231, 216 });
+            System.Guid eventInterfaceId = new System.Guid(new byte[] { 87, 80, 80, 170, 153, 44, 174, 66, 182, 181, 168, 188, 52, 53, 231, 216 });
             // A failed lookup throws here, before either field is set, so the next add retries
             // Init.
-            this.m_ConnectionPointContainer.FindConnectionPoint(ref tmp, out oConnectionPoint);
+            this.m_ConnectionPointContainer.FindConnectionPoint(ref eventInterfaceId, out oConnectionPoint);
             this.m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint)oConnectionPoint;
 
             this.m_aEventSinkHelpers = new System.Collections.ArrayList();
