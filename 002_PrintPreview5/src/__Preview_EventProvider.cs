@@ -167,7 +167,7 @@ namespace PrintPreview5 {
             // different interface from the wheel mouse one.
             System.Guid eventInterfaceId = new System.Guid(new byte[] { 127, 185, 75, 69, 138, 78, 41, 73, 156, 195, 209, 8, 163, 133, 115, 199 });
             this.m_ConnectionPointContainer.FindConnectionPoint(ref eventInterfaceId, out oConnectionPoint);
-            this.m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint)oConnectionPoint;
+            this.m_ConnectionPoint = oConnectionPoint;
 
             this.m_aEventSinkHelpers = new System.Collections.ArrayList();
         }

@@ -130,7 +130,7 @@ namespace PrintPreview5 {
             // A failed lookup throws here, before either field is set, so the next add retries
             // Init.
             this.m_ConnectionPointContainer.FindConnectionPoint(ref eventInterfaceId, out oConnectionPoint);
-            this.m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint)oConnectionPoint;
+            this.m_ConnectionPoint = oConnectionPoint;
 
             this.m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
