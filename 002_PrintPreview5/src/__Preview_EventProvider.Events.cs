@@ -16,7 +16,7 @@ namespace PrintPreview5 {
         /// <summary>
         /// Called by Dispose, as in the wheel mouse provider.
         /// </summary>
-        public void Finalize() {
+        public void Cleanup() {
             if (this.m_ConnectionPoint == null) {
                 return;
             }

@@ -13,7 +13,7 @@ namespace PrintPreview5 {
         /// Called by Dispose: unadvises every helper still hooked up, then releases the connection
         /// point and clears both fields. Nothing is hooked up while the connection point is null.
         /// </summary>
-        public void Finalize() {
+        public void Cleanup() {
             if (this.m_ConnectionPoint == null) {
                 return;
             }

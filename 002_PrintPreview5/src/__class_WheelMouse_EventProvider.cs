@@ -143,9 +143,9 @@ namespace PrintPreview5 {
             this.m_ConnectionPointContainer = (System.Runtime.InteropServices.ComTypes.IConnectionPointContainer)container;
         }
         public void Dispose() {
-            // This runs the finalizer's cleanup now, then suppresses the finalizer so that cleanup
-            // does not run a second time.
-            this.Finalize();
+            // Cleanup unadvises every helper and releases the connection point now. The class has
+            // no finalizer, so SuppressFinalize changes nothing.
+            this.Cleanup();
             System.GC.SuppressFinalize(this);
         }
     }
