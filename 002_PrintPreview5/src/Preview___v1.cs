@@ -10,10 +10,10 @@ namespace PrintPreview5
     using VBRUN;
 
     /// <summary>
-    /// COM import of the component's dual interface; TypeLibType 0x10 marks it dispatchable, so
-    /// every member must keep its DispId or late-bound calls reach the wrong member.
+    /// COM import of the component's dual interface, hidden in the type library; every member
+    /// must keep its DispId or late-bound calls reach the wrong member.
     /// </summary>
-    [ComImport, Guid("E38CC530-9C08-4BD9-82B3-0CFFC27B3F66"), TypeLibType((short) 0x10)]
+    [ComImport, Guid("E38CC530-9C08-4BD9-82B3-0CFFC27B3F66"), TypeLibType(TypeLibTypeFlags.FHidden)]
     public interface Preview___v1
     {
         /// <summary>

@@ -14,7 +14,7 @@ namespace PrintPreview5 {
     /// component exposes them there.
     /// </summary>
     [Guid("C28AFC35-8498-4FD2-B205-609A0A813800")]
-    [TypeLibType(((short)(16)))]
+    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComImport()]
     public interface Preview___v4 {
         

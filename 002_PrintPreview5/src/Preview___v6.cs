@@ -15,7 +15,7 @@ namespace PrintPreview5
     /// </summary>
     [GuidAttribute("DD146D8C-18C3-46C6-8019-B8D89FA65F3D")]
     [ComImportAttribute()]
-    [TypeLibTypeAttribute(((short)(16)))]
+    [TypeLibTypeAttribute(TypeLibTypeFlags.FHidden)]
     public interface Preview___v6
     {
         
