@@ -29,12 +29,12 @@ namespace PrintPreview5
         /// get_Item, let_Item and set_Item all share DispId 0, the default member, so callers reach
         /// them by indexing the object; let assigns a value and set assigns an object reference.
         /// </summary>
-        [MethodImpl(MethodImplOptions.InternalCall), SpecialName, DispId(0), TypeLibFunc(512)]
+        [MethodImpl(MethodImplOptions.InternalCall), SpecialName, DispId(0), TypeLibFunc(TypeLibFuncFlags.FUiDefault)]
         [return: MarshalAs(UnmanagedType.Struct)]
         object get_Item([In, MarshalAs(UnmanagedType.Struct)] object Key);
-        [MethodImpl(MethodImplOptions.InternalCall), SpecialName, TypeLibFunc(512), DispId(0)]
+        [MethodImpl(MethodImplOptions.InternalCall), SpecialName, TypeLibFunc(TypeLibFuncFlags.FUiDefault), DispId(0)]
         void let_Item([In, MarshalAs(UnmanagedType.Struct)] object Key, [In, MarshalAs(UnmanagedType.Struct)] object p1);
-        [MethodImpl(MethodImplOptions.InternalCall), SpecialName, DispId(0), TypeLibFunc(512)]
+        [MethodImpl(MethodImplOptions.InternalCall), SpecialName, DispId(0), TypeLibFunc(TypeLibFuncFlags.FUiDefault)]
         void set_Item([In, MarshalAs(UnmanagedType.Struct)] object Key, [In, MarshalAs(UnmanagedType.Struct)] object p1);
         [MethodImpl(MethodImplOptions.InternalCall), DispId(0x60030008)]
         [return: MarshalAs(UnmanagedType.Struct)]
@@ -53,7 +53,7 @@ namespace PrintPreview5
         /// IEnumVARIANT as an IEnumerator, so foreach over this interface works only while that
         /// DispId and marshaler stay as they are.
         /// </summary>
-        [MethodImpl(MethodImplOptions.InternalCall), TypeLibFunc(64), DispId(-4)]
+        [MethodImpl(MethodImplOptions.InternalCall), TypeLibFunc(TypeLibFuncFlags.FHidden), DispId(-4)]
         [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalType="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=2.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
         IEnumerator GetEnumerator();
         [MethodImpl(MethodImplOptions.InternalCall), DispId(0x6003000c)]
