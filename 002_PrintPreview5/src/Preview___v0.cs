@@ -773,7 +773,7 @@ namespace PrintPreview5
         /// use Type.Missing for the same purpose.
         /// </summary>
         [DispId(1610811175)]
-        void ModifyColumn([In, Out, MarshalAs(UnmanagedType.BStr)] ref string Id, [In, Out, Optional, MarshalAs(UnmanagedType.Struct)] ref object Title, [In, Out, Optional, DefaultParameterValue((int)(-1))] ref int ColWidth, [In, Out, Optional, DefaultParameterValue((int)(-1))] ref int ColSpaceLeft, [In, Out, Optional, DefaultParameterValue((int)(-1))] ref int ColSpaceRight, [In, Out, Optional, DefaultParameterValue((int)(-1))] ref int DecSpace, [In, Out, Optional, DefaultParameterValue(eColAlign.prCAError)] ref eColAlign Align, [In, Out, Optional, MarshalAs(UnmanagedType.Struct)] ref object Fmt, [In, Out, Optional, DefaultParameterValue(eFormatType.prFTError)] ref eFormatType FormatType, [In, Out, Optional, DefaultParameterValue(eCalcType.prCTError)] ref eCalcType CalcType);
+        void ModifyColumn([In, Out, MarshalAs(UnmanagedType.BStr)] ref string Id, [In, Out, Optional, MarshalAs(UnmanagedType.Struct)] ref object Title, [In, Out, Optional, DefaultParameterValue(-1)] ref int ColWidth, [In, Out, Optional, DefaultParameterValue(-1)] ref int ColSpaceLeft, [In, Out, Optional, DefaultParameterValue(-1)] ref int ColSpaceRight, [In, Out, Optional, DefaultParameterValue(-1)] ref int DecSpace, [In, Out, Optional, DefaultParameterValue(eColAlign.prCAError)] ref eColAlign Align, [In, Out, Optional, MarshalAs(UnmanagedType.Struct)] ref object Fmt, [In, Out, Optional, DefaultParameterValue(eFormatType.prFTError)] ref eFormatType FormatType, [In, Out, Optional, DefaultParameterValue(eCalcType.prCTError)] ref eCalcType CalcType);
 
         [DispId(1610811176)]
         void About();
