@@ -2920,19 +2920,19 @@ namespace Xceed.SmartUI
       // '&' has no following character and is skipped.
       if( m_text == null )
         return string.Empty;
-      StringBuilder builder1 = new StringBuilder( 2 );
-      int num1 = ( m_text.Length - 1 );
-      char ch1 = '&';
-      int num2 = m_text.IndexOf( '&' );
-      while( ( num2 >= 0 ) && ( num2 < num1 ) )
+      StringBuilder mnemonics = new StringBuilder( 2 );
+      int lastIndex = ( m_text.Length - 1 );
+      char letter = '&';
+      int index = m_text.IndexOf( '&' );
+      while( ( index >= 0 ) && ( index < lastIndex ) )
       {
-        num2++;
-        ch1 = m_text[num2];
-        if( ch1 != '&' )
-          builder1.Append( ch1 );
-        num2 = m_text.IndexOf( '&', num2 + 1 );
+        index++;
+        letter = m_text[index];
+        if( letter != '&' )
+          mnemonics.Append( letter );
+        index = m_text.IndexOf( '&', index + 1 );
       }
-      return builder1.ToString();
+      return mnemonics.ToString();
     }
     #endregion
 
