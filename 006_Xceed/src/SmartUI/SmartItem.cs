@@ -171,9 +171,9 @@ namespace Xceed.SmartUI
         // root it returns null.
         if( cursor == ( Cursor )null )
         {
-          SmartControl MyParentTree = this.RootSmartControl;
-          if( MyParentTree != null )
-            return MyParentTree.Cursor;
+          SmartControl rootControl = this.RootSmartControl;
+          if( rootControl != null )
+            return rootControl.Cursor;
         }
 
         return cursor;
@@ -1350,27 +1350,27 @@ namespace Xceed.SmartUI
     {
       get
       {
-        SmartControl parentCtrl = this.RootSmartControl;
+        SmartControl rootControl = this.RootSmartControl;
 
-        return parentCtrl != null && parentCtrl.SelectedItem == this;
+        return rootControl != null && rootControl.SelectedItem == this;
       }
       set
       {
-        SmartControl parentControl = this.RootSmartControl;
-        if( parentControl != null )
+        SmartControl rootControl = this.RootSmartControl;
+        if( rootControl != null )
         {
           // Selection is held by the root control, so at most one item per root is selected.
           // Without a root, setting has no effect.
           if( value )
           {
-            parentControl.SelectedItem = this;
+            rootControl.SelectedItem = this;
             this.CheckVirtualControlNeed();
           }
           else
           {
             //the parent tree will raise the SelectedChanged event.
-            if( parentControl.SelectedItem == this )
-              parentControl.SelectedItem = null;
+            if( rootControl.SelectedItem == this )
+              rootControl.SelectedItem = null;
           }
         }
       }
@@ -1814,13 +1814,13 @@ namespace Xceed.SmartUI
     {
       get
       {
-        SmartControl parentCtrl = this.RootSmartControl;
+        SmartControl rootControl = this.RootSmartControl;
 
         // In the designer only types marked ActiveInDesigner report hover. Disabled items never
         // do.
-        return this.IsEnabled && parentCtrl != null && m_containingCollection != null &&
-          parentCtrl.GetMouseOverSmartItem() == this &&
-          ( !parentCtrl.DesignModeInternal || this.ActiveInDesigner );
+        return this.IsEnabled && rootControl != null && m_containingCollection != null &&
+          rootControl.GetMouseOverSmartItem() == this &&
+          ( !rootControl.DesignModeInternal || this.ActiveInDesigner );
       }
     }
     #endregion
@@ -2041,10 +2041,10 @@ namespace Xceed.SmartUI
     {
       get
       {
-        SmartControl parentCtrl = this.RootSmartControl;
+        SmartControl rootControl = this.RootSmartControl;
         // A disabled root control disables every item. Otherwise an item is enabled only if it and
         // all its ancestors are enabled.
-        if( parentCtrl != null && !parentCtrl.Enabled )
+        if( rootControl != null && !rootControl.Enabled )
           return false;
 
         SmartItem parentItem = this.ParentItem;
@@ -2673,25 +2673,25 @@ namespace Xceed.SmartUI
 
     public void OpenDropDown()
     {
-      SmartControl mParentTree = this.ParentSmartControl;
-      if( mParentTree != null )
-        mParentTree.Items.DroppedDownItem = this;
+      SmartControl parentControl = this.ParentSmartControl;
+      if( parentControl != null )
+        parentControl.Items.DroppedDownItem = this;
     }
     #endregion
 
     #region CloseDropDown
     public void CloseDropDown( bool allLevels )
     {
-      SmartControl parentCtrl = this.RootSmartControl;
-      if( parentCtrl == null || m_containingCollection == null )
+      SmartControl rootControl = this.RootSmartControl;
+      if( rootControl == null || m_containingCollection == null )
         return;
 
       // With allLevels, whatever item the root has dropped down is closed, not only this one.
       if( allLevels )
       {
-        if( parentCtrl.Items.DroppedDownItem != null )
+        if( rootControl.Items.DroppedDownItem != null )
         {
-          parentCtrl.Items.DroppedDownItem = null;
+          rootControl.Items.DroppedDownItem = null;
           return;
         }
       }
@@ -2990,13 +2990,13 @@ namespace Xceed.SmartUI
     {
       get
       {
-        SmartControl parentCtrl = this.RootSmartControl;
+        SmartControl rootControl = this.RootSmartControl;
         SmartControl parent = this.ParentSmartControl;
 
         // Same rule as HasMouseOver, but based on the item the parent control records as pressed.
         return this.IsEnabled &&
-          parentCtrl != null && m_containingCollection != null && parent != null && parent.DownSmartItemInternal == this &&
-          ( !parentCtrl.DesignModeInternal || this.ActiveInDesigner );
+          rootControl != null && m_containingCollection != null && parent != null && parent.DownSmartItemInternal == this &&
+          ( !rootControl.DesignModeInternal || this.ActiveInDesigner );
       }
     }
     #endregion
@@ -3451,16 +3451,16 @@ namespace Xceed.SmartUI
       m_subSmartControl.Items.SmartControl = m_subSmartControl;
       SmartControl parentCtrl = this.ParentSmartControl;
       m_subSmartControl.ItemsImageList = parentCtrl != null ? parentCtrl.ItemsImageList : null;
-      SmartControl myTree = this.RootSmartControl;
-      if( myTree != null )
+      SmartControl rootControl = this.RootSmartControl;
+      if( rootControl != null )
       {
-        m_subSmartControl.InternalShowKeyboardCues = myTree.InternalShowKeyboardCues;
-        m_subSmartControl.Opacity = myTree.Opacity;
-        m_subSmartControl.Font = myTree.Font;
+        m_subSmartControl.InternalShowKeyboardCues = rootControl.InternalShowKeyboardCues;
+        m_subSmartControl.Opacity = rootControl.Opacity;
+        m_subSmartControl.Font = rootControl.Font;
 
         // In design mode the sub control shows only sited items and click-here items; other
         // children are removed.
-        if( myTree.SmartDesignMode && ( !m_clickHereItem ) )
+        if( rootControl.SmartDesignMode && ( !m_clickHereItem ) )
         {
           m_subSmartControl.SetSmartDesignMode( true );
 
