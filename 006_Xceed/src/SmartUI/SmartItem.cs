@@ -169,7 +169,7 @@ namespace Xceed.SmartUI
 
         // With no own cursor and no default, the item shows the root control's cursor. Without a
         // root it returns null.
-        if( cursor == ( Cursor )null )
+        if( cursor == null )
         {
           SmartControl rootControl = this.RootSmartControl;
           if( rootControl != null )
@@ -181,7 +181,7 @@ namespace Xceed.SmartUI
       set
       {
         // Assigning null removes the stored cursor and falls back to the default or inherited one.
-        if( value == ( Cursor )null )
+        if( value == null )
         {
           this.ResetCursor();
           return;

@@ -90,9 +90,9 @@ namespace Xceed.SmartUI.ScrollBars
 
                   offsetScrollBar = new Point(
                     m_startOffsetScrollBars.X,
-                      (int)( m_startOffsetScrollBars.Y + deltaPosition *
+                      m_startOffsetScrollBars.Y + deltaPosition *
                           this.ContainingCollection.AssociatedCollection.Layout.SizeNeededForDrawingSmartItems.Height /
-                          Math.Max( ( this.ContainingCollection.AssociatedCollection.SizeAvailableForDrawingItems.Height - 2 * SystemInformation.VerticalScrollBarWidth), 1 ) ) );
+                          Math.Max( ( this.ContainingCollection.AssociatedCollection.SizeAvailableForDrawingItems.Height - 2 * SystemInformation.VerticalScrollBarWidth), 1 ) );
 
               }
               else
@@ -103,9 +103,9 @@ namespace Xceed.SmartUI.ScrollBars
                       deltaPosition = Control.MousePosition.X - m_startPoint.X;
 
                   offsetScrollBar = new Point(
-                      (int)( m_startOffsetScrollBars.X + deltaPosition *
+                      m_startOffsetScrollBars.X + deltaPosition *
                           this.ContainingCollection.AssociatedCollection.Layout.SizeNeededForDrawingSmartItems.Width /
-                          Math.Max( ( this.ContainingCollection.AssociatedCollection.SizeAvailableForDrawingItems.Width - 2 * SystemInformation.VerticalScrollBarWidth), 1 ) ),
+                          Math.Max( ( this.ContainingCollection.AssociatedCollection.SizeAvailableForDrawingItems.Width - 2 * SystemInformation.VerticalScrollBarWidth), 1 ),
                     m_startOffsetScrollBars.Y );
 
               }

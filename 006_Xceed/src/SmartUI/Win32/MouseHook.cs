@@ -58,7 +58,7 @@ namespace Xceed.SmartUI.Win32
 			{
 				// A button press on any window other than the owner, or its drop-downs, closes the
 				// open drop-down. Mouse moves are ignored.
-				if( (Owner.Handle != (IntPtr)mouse.hwnd) && (Owner.FindDropDownForm( hwndParent ) == null) )
+				if( (Owner.Handle != mouse.hwnd) && (Owner.FindDropDownForm( hwndParent ) == null) )
 				{
 					{
 						switch ( (int) wparam )
