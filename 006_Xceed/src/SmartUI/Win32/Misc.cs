@@ -86,10 +86,10 @@ namespace Xceed.SmartUI.Win32
 			bounds.Offset( (int) graphics.Transform.OffsetX, (int) graphics.Transform.OffsetY );
 
 			// We need hDC to use hfont.
-			IntPtr wpardc = graphics.GetHdc(); 
+			IntPtr hdc = graphics.GetHdc(); 
 
 			// If no device context is available, nothing is drawn.
-			if ( wpardc != IntPtr.Zero )
+			if ( hdc != IntPtr.Zero )
 			{
 				win32rect aRect = new win32rect( bounds );
 
@@ -98,42 +98,42 @@ namespace Xceed.SmartUI.Win32
 					// var declaration
 					IntPtr hFont		= font.ToHfont();
 					// The old font is kept so it can be selected back before hFont is deleted.
-					IntPtr oldFont		= SelectObject( wpardc, hFont);
+					IntPtr oldFont		= SelectObject( hdc, hFont);
 					// Builds a COLORREF in 0x00BBGGRR order. For example R=0x12, G=0x34, B=0x56
 					// gives 0x563412.
-					int oldTextColor	= SetTextColor( wpardc, 
+					int oldTextColor	= SetTextColor( hdc, 
 						(foreColor.B & 0xff) << 16
 						| 	(foreColor.G & 0xff) << 8
 						|	foreColor.R & 0xff );
 					// Mode 1 draws text without filling its background, so what is already under
 					// the text stays visible.
-					int oldBkMode		= SetBkMode( wpardc, 1 );
+					int oldBkMode		= SetBkMode( hdc, 1 );
 
 					try
 					{
-						DrawTextUnicode( wpardc, text, text.Length, ref aRect, 0x2000 );
+						DrawTextUnicode( hdc, text, text.Length, ref aRect, 0x2000 );
 					}
 					catch
 					{
 						// A failed call into the Unicode entry point throws, for example when it
 						// cannot be found, so the ANSI entry point is tried with the same
 						// arguments.
-						DrawText( wpardc, text, text.Length, ref aRect, 0x2000 );
+						DrawText( hdc, text, text.Length, ref aRect, 0x2000 );
 					}
 
 					// State is restored in reverse order, and the font is deselected before
 					// DeleteObject, because a GDI object should not be deleted while it is still
 					// selected.
-					SetBkMode( wpardc, oldBkMode );
-					SetTextColor( wpardc, oldTextColor );
-					SelectObject( wpardc, oldFont );
+					SetBkMode( hdc, oldBkMode );
+					SetTextColor( hdc, oldTextColor );
+					SelectObject( hdc, oldFont );
 					DeleteObject( hFont );
 				}
 				finally
 				{
 					// The HDC must be released before the Graphics can be used again, even if
 					// drawing threw.
-					graphics.ReleaseHdc( wpardc );
+					graphics.ReleaseHdc( hdc );
 				}
 			}
 		}
