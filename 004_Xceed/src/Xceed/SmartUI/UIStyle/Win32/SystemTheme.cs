@@ -894,7 +894,7 @@ namespace Xceed.SmartUI.UIStyle.Win32
 
         string res = stringBuffer.Substring( from, to - from );
 
-        string[] lignes = res.Split( (char[])new char[] { '\n', '\r' } );
+        string[] lignes = res.Split( new char[] { '\n', '\r' } );
 
         foreach( string s in lignes )
         {
