@@ -737,16 +737,16 @@ namespace Xceed.SmartUI.UIStyle.Win32
     /// </summary>
     private static System.Drawing.Bitmap LoadBitmapFromDLL( string dllFileName, int resourceID )
     {
-      IntPtr resoucreDLL = IntPtr.Zero;
+      IntPtr resourceDLL = IntPtr.Zero;
       IntPtr bitmapHandle = IntPtr.Zero;
       System.Drawing.Bitmap glyph = null;
 
       StringBuilder dllFileName_sb = new StringBuilder( dllFileName );
-      resoucreDLL = LoadLibraryEx( dllFileName_sb, 0, LOAD_IGNORE_CODE_AUTHZ_LEVEL | DONT_RESOLVE_DLL_REFERENCES | LOAD_LIBRARY_AS_DATAFILE );
+      resourceDLL = LoadLibraryEx( dllFileName_sb, 0, LOAD_IGNORE_CODE_AUTHZ_LEVEL | DONT_RESOLVE_DLL_REFERENCES | LOAD_LIBRARY_AS_DATAFILE );
 
-      if( resoucreDLL != IntPtr.Zero )
+      if( resourceDLL != IntPtr.Zero )
       {
-        bitmapHandle = LoadBitmap( resoucreDLL, resourceID );
+        bitmapHandle = LoadBitmap( resourceDLL, resourceID );
         if( bitmapHandle != IntPtr.Zero )
         {
           // FromHbitmap copies the pixels, so deleting the handle afterward leaves the Bitmap
@@ -761,10 +761,10 @@ namespace Xceed.SmartUI.UIStyle.Win32
         bitmapHandle = IntPtr.Zero;
       }
 
-      if( resoucreDLL != IntPtr.Zero )
+      if( resourceDLL != IntPtr.Zero )
       {
-        FreeLibrary( resoucreDLL );
-        resoucreDLL = IntPtr.Zero;
+        FreeLibrary( resourceDLL );
+        resourceDLL = IntPtr.Zero;
       }
 
       return glyph;
