@@ -297,16 +297,16 @@ namespace Xceed.SmartUI.UIStyle.Win32
     /// Uses the default resolution of a new 1x1 bitmap, which follows the screen DPI. The 96 is
     /// replaced in every case.
     /// </summary>
-    internal static int GetScreenDepth()
+    internal static int GetScreenDpi()
     {
-      int screenDepth = 96;
+      int screenDpi = 96;
 
       using( Bitmap screen = new Bitmap( 1, 1 ) )
       {
-        screenDepth = (int)screen.HorizontalResolution;
+        screenDpi = (int)screen.HorizontalResolution;
       }
 
-      return screenDepth;
+      return screenDpi;
     }
 
     /// <summary>
@@ -356,7 +356,7 @@ namespace Xceed.SmartUI.UIStyle.Win32
 
       // Theme file name, color, size and DPI all go into the name, so a change in any of them
       // gives a different file. For example: v3.3.Luna.NormalColor.NormalSize.96dpi.resources.
-      return Path.Combine( directory_name, "v3.3." + Path.GetFileNameWithoutExtension( name.ToString() ) + "." + colorBuff.ToString() + "." + sizeBuff.ToString() + "." + GetScreenDepth().ToString( CultureInfo.InvariantCulture ) + "dpi.resources" );
+      return Path.Combine( directory_name, "v3.3." + Path.GetFileNameWithoutExtension( name.ToString() ) + "." + colorBuff.ToString() + "." + sizeBuff.ToString() + "." + GetScreenDpi().ToString( CultureInfo.InvariantCulture ) + "dpi.resources" );
     }
 
     /// <summary>
@@ -437,13 +437,13 @@ namespace Xceed.SmartUI.UIStyle.Win32
                 {
                   this.Bitmap = this.Image1;
 
-                  int screenDepth = SystemTheme.GetScreenDepth();
+                  int screenDpi = SystemTheme.GetScreenDpi();
 
-                  if( ( this.MinDpi3 > 0 ) && ( screenDepth > this.MinDpi3 ) && ( this.Image3 != null ) )
+                  if( ( this.MinDpi3 > 0 ) && ( screenDpi > this.MinDpi3 ) && ( this.Image3 != null ) )
                   {
                     this.Bitmap = this.Image3;
                   }
-                  else if( ( this.MinDpi2 > 0 ) && ( screenDepth > this.MinDpi2 ) && ( this.Image2 != null ) )
+                  else if( ( this.MinDpi2 > 0 ) && ( screenDpi > this.MinDpi2 ) && ( this.Image2 != null ) )
                   {
                     this.Bitmap = this.Image2;
                   }
