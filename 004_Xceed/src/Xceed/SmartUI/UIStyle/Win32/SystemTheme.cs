@@ -356,7 +356,7 @@ namespace Xceed.SmartUI.UIStyle.Win32
 
       // Theme file name, color, size and DPI all go into the name, so a change in any of them
       // gives a different file. For example: v3.3.Luna.NormalColor.NormalSize.96dpi.resources.
-      return Path.Combine( directory_name, "v3.3." + Path.GetFileNameWithoutExtension( name.ToString() ) + "." + colorBuff.ToString() + "." + sizeBuff.ToString() + "." + GetScreenDpi().ToString( CultureInfo.InvariantCulture ) + "dpi.resources" );
+      return Path.Combine( directory_name, "v" + _XceedVersionInfo.BaseVersion + "." + Path.GetFileNameWithoutExtension( name.ToString() ) + "." + colorBuff.ToString() + "." + sizeBuff.ToString() + "." + GetScreenDpi().ToString( CultureInfo.InvariantCulture ) + "dpi.resources" );
     }
 
     /// <summary>
