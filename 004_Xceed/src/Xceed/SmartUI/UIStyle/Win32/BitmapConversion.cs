@@ -109,7 +109,7 @@ namespace Xceed.SmartUI.UIStyle.Win32
       char chSig2 = (char)0;
       int nFileSize = 0;
       int nImageBitsOffset = 0;
-      int nHeaderBitmapSize = 0;
+      int nBitmapWidth = 0;
       ushort nImageBitCount = 0;
       ushort nImagePlanes = 0;
       int nBitmapHeight = 0;
@@ -134,7 +134,7 @@ namespace Xceed.SmartUI.UIStyle.Win32
         return null;
 
       // Offset 18 is the header's width field, and it is used as the pixel row stride.
-      nHeaderBitmapSize = BytesToInt( 18 );
+      nBitmapWidth = BytesToInt( 18 );
       nBitmapHeight = BytesToInt( 22 );
       nImagePlanes = BytesToShort( 26 );
       nImageBitCount = BytesToShort( 28 );
@@ -145,7 +145,7 @@ namespace Xceed.SmartUI.UIStyle.Win32
         return null;
 
       int nNewBitmapHeight = nBitmapHeight;
-      int nNewBitmapWidth = nHeaderBitmapSize;
+      int nNewBitmapWidth = nBitmapWidth;
 
       if( m_newHeight > 0 )
         nNewBitmapHeight = m_newHeight;
@@ -156,11 +156,11 @@ namespace Xceed.SmartUI.UIStyle.Win32
       Bitmap bitmapTemp = new Bitmap( nNewBitmapWidth, nNewBitmapHeight, PixelFormat.Format32bppArgb );
 
       // Rows start ImageOffsetY rows into the pixel data, at 4 bytes per pixel.
-      int nOffset = nImageBitsOffset + ( m_imageOffsetY * nHeaderBitmapSize * 4 );
+      int nOffset = nImageBitsOffset + ( m_imageOffsetY * nBitmapWidth * 4 );
       int nOffsetx = m_imageOffsetX * 4;
       // This is the jump from the end of the copied span to the start of the next row's window,
       // including the left skip.
-      int nOffsetNextLine = ( nHeaderBitmapSize - nNewBitmapWidth ) * 4 - nOffsetx;
+      int nOffsetNextLine = ( nBitmapWidth - nNewBitmapWidth ) * 4 - nOffsetx;
 
       bool alphaSet = false;
 
