@@ -83,16 +83,16 @@ namespace Xceed.SmartUI.UIStyle.SmartSkins
 
             if (alpha == 255)
             {
-                using (LinearGradientBrush mBrushWindowGradient = new LinearGradientBrush(start, end, m_color1, m_color2))
+                using (LinearGradientBrush gradientBrush = new LinearGradientBrush(start, end, m_color1, m_color2))
                 {
-                    graphics.FillRectangle(mBrushWindowGradient, rectangle);
+                    graphics.FillRectangle(gradientBrush, rectangle);
                 }
             }
             else
             {
-                using (LinearGradientBrush mBrushWindowGradient = new LinearGradientBrush(start, end, Color.FromArgb(m_color1.A * alpha / 255, m_color1), Color.FromArgb(m_color2.A * alpha / 255, m_color2)))
+                using (LinearGradientBrush gradientBrush = new LinearGradientBrush(start, end, Color.FromArgb(m_color1.A * alpha / 255, m_color1), Color.FromArgb(m_color2.A * alpha / 255, m_color2)))
                 {
-                    graphics.FillRectangle(mBrushWindowGradient, rectangle);
+                    graphics.FillRectangle(gradientBrush, rectangle);
                 }
             }
         }
