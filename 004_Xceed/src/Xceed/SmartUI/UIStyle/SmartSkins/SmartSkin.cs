@@ -31,14 +31,14 @@ namespace Xceed.SmartUI.UIStyle.SmartSkins
         {
             Point offset = rectangle.Location;
 
-            Rectangle oldRect = new Rectangle(Point.Empty, rectangle.Size);
+            Rectangle calibratedRect = new Rectangle(Point.Empty, rectangle.Size);
 
             // need to translate to apply to given rect
             if (offset != Point.Empty)
                 graphics.TranslateTransform(offset.X, offset.Y);
 
             // Draw with calibrated rectangle (i.e. starting from zero, but with the correct size)
-            Draw(graphics, oldRect, opacity);
+            Draw(graphics, calibratedRect, opacity);
 
             // Remove temporary translate offset
             if (offset != Point.Empty)
