@@ -1698,6 +1698,7 @@ Public Class SuDokuGrid
         Dim slot As Integer
         Dim num As Integer
         Dim pos As Integer, target As Integer
+        Dim row As Integer, col As Integer, n As Integer
 
         For num = 1 To 9
             row1 = 0
@@ -2308,24 +2309,24 @@ Public Class SuDokuGrid
         For box = 0 To 8
             ' gVals is indexed by candidate 1 to 9; slot 0 is not written here.
             ReDim MygCheck(box).gVals(9)
-            For target = 1 To 9
-                MygCheck(box).gVals(target).gVal = 0
-                MygCheck(box).gVals(target).ct = 0
-                MygCheck(box).gVals(target).gX = -1
-                MygCheck(box).gVals(target).gY = -1
+            For n = 1 To 9
+                MygCheck(box).gVals(n).gVal = 0
+                MygCheck(box).gVals(n).ct = 0
+                MygCheck(box).gVals(n).gX = -1
+                MygCheck(box).gVals(n).gY = -1
             Next
         Next
         For box = 0 To 8
             SetMyXY(box, leftCol, topRow)
-            For pos = topRow To topRow + 2
-                For num = leftCol To leftCol + 2
-                    If MyRows(pos).cells(num).Guess = 0 Then
-                        For target = 1 To 9
-                            If MyRows(pos).cells(num).Possible(target) Then
-                                MygCheck(box).gVals(target).ct += 1
-                                MygCheck(box).gVals(target).gVal = target
-                                MygCheck(box).gVals(target).gX = num
-                                MygCheck(box).gVals(target).gY = pos
+            For row = topRow To topRow + 2
+                For col = leftCol To leftCol + 2
+                    If MyRows(row).cells(col).Guess = 0 Then
+                        For n = 1 To 9
+                            If MyRows(row).cells(col).Possible(n) Then
+                                MygCheck(box).gVals(n).ct += 1
+                                MygCheck(box).gVals(n).gVal = n
+                                MygCheck(box).gVals(n).gX = col
+                                MygCheck(box).gVals(n).gY = row
                             End If
                         Next
                     End If
@@ -2334,21 +2335,21 @@ Public Class SuDokuGrid
         Next
         For box = 0 To 8
             SetMyXY(box, leftCol, topRow)
-            For pos = topRow To topRow + 2
-                For num = leftCol To leftCol + 2
-                    If MyRows(pos).cells(num).Guess = 0 Then
-                        For target = 1 To 9
-                            If MygCheck(box).gVals(target).ct = 1 Then
-                                Curnum = target
-                                CurY = MygCheck(box).gVals(target).gY
-                                CurX = MygCheck(box).gVals(target).gX
+            For row = topRow To topRow + 2
+                For col = leftCol To leftCol + 2
+                    If MyRows(row).cells(col).Guess = 0 Then
+                        For n = 1 To 9
+                            If MygCheck(box).gVals(n).ct = 1 Then
+                                Curnum = n
+                                CurY = MygCheck(box).gVals(n).gY
+                                CurX = MygCheck(box).gVals(n).gX
                                 CurGrid = box
                                 If PutInGrid(False) Then
                                     ClearSq()
                                     PaintNum(Brushes.Black)
                                     DrawNotes()
                                     Flash(CurY, CurX) = True
-                                    MygCheck(box).gVals(target).ct = 0
+                                    MygCheck(box).gVals(n).ct = 0
                                 Else
                                     DrawNotes()
                                 End If
@@ -2359,23 +2360,23 @@ Public Class SuDokuGrid
             Next
         Next
         For box = 0 To 8
-            For pos = 0 To 8
-                For num = 0 To 8
+            For row = 0 To 8
+                For col = 0 To 8
                     For slot = 0 To 2
-                        cellCounts(box, pos, num, slot) = 0
+                        cellCounts(box, row, col, slot) = 0
                     Next
                 Next
             Next
         Next
         For box = 0 To 8
             SetMyXY(box, leftCol, topRow)
-            For pos = topRow To topRow + 2
-                For num = leftCol To leftCol + 2
-                    If MyRows(pos).cells(num).Guess = 0 Then
-                        For target = 1 To 9
-                            If MyRows(pos).cells(num).Possible(target) Then
-                                cellCounts(box, pos, num, 0) += 1
-                                cellCounts(box, pos, num, 1) = target
+            For row = topRow To topRow + 2
+                For col = leftCol To leftCol + 2
+                    If MyRows(row).cells(col).Guess = 0 Then
+                        For n = 1 To 9
+                            If MyRows(row).cells(col).Possible(n) Then
+                                cellCounts(box, row, col, 0) += 1
+                                cellCounts(box, row, col, 1) = n
                             End If
                         Next
                     End If
@@ -2384,12 +2385,12 @@ Public Class SuDokuGrid
         Next
         For box = 0 To 8
             SetMyXY(box, leftCol, topRow)
-            For pos = topRow To topRow + 2
-                For num = leftCol To leftCol + 2
-                    If cellCounts(box, pos, num, 0) = 1 Then
-                        Curnum = cellCounts(box, pos, num, 1)
-                        CurY = pos
-                        CurX = num
+            For row = topRow To topRow + 2
+                For col = leftCol To leftCol + 2
+                    If cellCounts(box, row, col, 0) = 1 Then
+                        Curnum = cellCounts(box, row, col, 1)
+                        CurY = row
+                        CurX = col
                         CurGrid = box
                         If PutInGrid(False) Then
                             ClearSq()
