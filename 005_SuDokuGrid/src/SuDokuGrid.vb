@@ -2452,8 +2452,6 @@ Public Class SuDokuGrid
         Dim found As Boolean
         Dim line As String
         Dim highest As Integer
-        Dim result As Long
-        Dim value As Integer
         Dim n As Integer
         Dim pos As Integer = 0
         count = 0
@@ -2472,8 +2470,7 @@ Public Class SuDokuGrid
         gen.Start()
         IO.File.WriteAllText(workFile, gen.StandardOutput.ReadToEnd())
         gen.WaitForExit()
-        result = gen.ExitCode
-        If result = 0 Then
+        If gen.ExitCode = 0 Then
             FileOpen(1, workFile, OpenMode.Input)
             LineInput(1)
             LineInput(1)
@@ -2609,7 +2606,6 @@ Public Class SuDokuGrid
                                     CurX += 1
                                 Case "1", "2", "3", "4", "5", "6", "7", "8", "9"
                                     count += 1
-                                    value = CInt(Val(part))
                                     GetGrid()
                                     Curnum = CInt(Val(part))
                                     ' The solution sets Answer only; guesses and candidates are
@@ -2649,7 +2645,7 @@ Public Class SuDokuGrid
         Dim line As String = LineInput(1)
         Dim highest As Integer = 0
         part = Mid(line, 11, 2)
-        Dim value As Integer, n As Integer, pos As Integer
+        Dim n As Integer, pos As Integer
         If Val(part) < DiffMin Or Val(part) > DiffMax Then
             found = False
             Do
@@ -2772,7 +2768,6 @@ Public Class SuDokuGrid
                                 CurX += 1
                             Case "1", "2", "3", "4", "5", "6", "7", "8", "9"
                                 count += 1
-                                value = CInt(Val(part))
                                 GetGrid()
                                 Curnum = CInt(Val(part))
                                 PutInAnswers()
