@@ -2894,9 +2894,9 @@ Public Class SuDokuGrid
     End Function
 
     ''' <summary>
-    ''' Board column for column y of box g. Example: g = 7, y = 2 gives 3 + 2 = 5.
+    ''' Board column for column x of box g. Example: g = 7, x = 2 gives 3 + 2 = 5.
     ''' </summary>
-    Public Function GetCurCol(ByVal g As Integer, ByVal y As Integer) As Integer
+    Public Function GetCurCol(ByVal g As Integer, ByVal x As Integer) As Integer
         Dim col As Integer
         Select Case g
             Case 0, 3, 6
@@ -2906,7 +2906,7 @@ Public Class SuDokuGrid
             Case 2, 5, 8
                 col = 6
         End Select
-        col = col + y
+        col = col + x
         Return col
     End Function
 
@@ -2930,9 +2930,9 @@ Public Class SuDokuGrid
         Return False
     End Function
 
-    Public Function InGrid(ByVal v As Integer, ByVal r As Integer) As Boolean
+    Public Function InGrid(ByVal v As Integer, ByVal g As Integer) As Boolean
         Dim leftCol As Integer, topRow As Integer
-        Select Case r
+        Select Case g
             Case 0 : topRow = 0 : leftCol = 0
             Case 1 : topRow = 0 : leftCol = 3
             Case 2 : topRow = 0 : leftCol = 6
@@ -3277,9 +3277,9 @@ Public Class SuDokuGrid
             SaveWorkFile("1")
             SaveWorkFile("2")
             num = 0
-            ' GetIt with 0 returns the lowest candidate of the first empty cell in row-major
+            ' GetCandidate with 0 returns the lowest candidate of the first empty cell in row-major
             ' order.
-            num = GetIt(num)
+            num = GetCandidate(num)
             sq.X = -1
             ' X of -1 makes GetNextSq start at column 0 of row 0.
             sq.Y = 0
@@ -3310,10 +3310,10 @@ Public Class SuDokuGrid
                     End If
                 Else
                     ' No cell is left for this number, so the last valid checkpoint comes back.
-                    ' GetIt then picks a candidate other than num in the first empty cell, and the
+                    ' GetCandidate then picks a candidate other than num in the first empty cell, and the
                     ' scan restarts.
                     LoadWorkFile("2")
-                    num = GetIt(num)
+                    num = GetCandidate(num)
                     sq.X = -1
                     sq.Y = 0
                 End If
@@ -3335,7 +3335,7 @@ Public Class SuDokuGrid
                 ' Reaching row 8 or column 8 switches to another candidate and restarts the scan
                 ' from the top.
                 If sq.X = 8 Or sq.Y = 8 Then
-                    num = GetIt(num)
+                    num = GetCandidate(num)
                     sq.X = -1
                     sq.Y = 0
                 End If
@@ -3649,7 +3649,7 @@ Public Class SuDokuGrid
     ''' with c nonzero its lowest candidate other than c. It returns 0 when no cell is empty, and
     ''' also when the cell has no such candidate.
     ''' </summary>
-    Private Function GetIt(ByVal c As Integer) As Integer
+    Private Function GetCandidate(ByVal c As Integer) As Integer
         Dim result As Integer
         ' col starts at -1 so the first step lands on cell (0, 0).
         Dim col As Integer = -1
